@@ -1,0 +1,51 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Picphotolibrary As System.Windows.Forms.PictureBox
+    Friend WithEvents Picarmadaproject As System.Windows.Forms.PictureBox
+    Friend WithEvents Picclassroomantarctica As System.Windows.Forms.PictureBox
+    Friend WithEvents Picmartingrund As System.Windows.Forms.PictureBox
+    Friend WithEvents Picbpcrc As System.Windows.Forms.PictureBox
+    Friend WithEvents Picantarcticawebcams As System.Windows.Forms.PictureBox
+    Friend WithEvents Picdiscoveringantarctica As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SleepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator50 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RestartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator40 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ShutdownToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator51 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator53 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator52 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PicMyNotes As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PicTopBar As System.Windows.Forms.PictureBox
+    Friend WithEvents lblBlueBar As System.Windows.Forms.Label
+    Friend WithEvents PicBanksUSA As System.Windows.Forms.PictureBox
+    Friend WithEvents ContextBanksUSA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents BankOfAmericaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoBankUSAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextNewsUSA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CNNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FoxNewsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoNewsUSAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblCatSeperatorUSA As System.Windows.Forms.Label
+    Friend WithEvents ContextStoresUSA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents BestBuyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TargetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WalmartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoStoreUSAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PicZillow As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripSeparator56 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator55 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator54 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HowitworksBankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator57 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HowitworksNewsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator59 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,50 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DownloaderInformatiomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextRight As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents PicToolsThings As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemShowVideos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PicSnapDeal As System.Windows.Forms.PictureBox
+    Friend WithEvents PicIndiaTimes As System.Windows.Forms.PictureBox
+    Friend WithEvents PichdfcBank As System.Windows.Forms.PictureBox
+    Friend WithEvents PicIciciBankIN As System.Windows.Forms.PictureBox
+    Friend WithEvents PicGoogleIN As System.Windows.Forms.PictureBox
+    Friend WithEvents PicpayTM As System.Windows.Forms.PictureBox
+    Friend WithEvents PicOnlineSBI As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAmazonIN As System.Windows.Forms.PictureBox
+    Friend WithEvents PicStackOverflowIN As System.Windows.Forms.PictureBox
+    Friend WithEvents picFlipKart As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PicAmazonJap As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAmebloJ As System.Windows.Forms.PictureBox
+    Friend WithEvents PicDMMj As System.Windows.Forms.PictureBox
+    Friend WithEvents PicFC2j As System.Windows.Forms.PictureBox
+    Friend WithEvents PicGoogleJ As System.Windows.Forms.PictureBox
+    Friend WithEvents PicNicovideoJ As System.Windows.Forms.PictureBox
+    Friend WithEvents PicKakakuJ As System.Windows.Forms.PictureBox
+    Friend WithEvents PicLiveDoorJ As System.Windows.Forms.PictureBox
+    Friend WithEvents PicRakutenJ As System.Windows.Forms.PictureBox
+    Friend WithEvents PicYahooJapan As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCountry As System.Windows.Forms.Label
+    Friend WithEvents PicGoogleGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAmazonGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBildGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicChipGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicEbayGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicGmxGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicMobileGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicSpiegelGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicTonlineGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWebGer As System.Windows.Forms.PictureBox
+    Friend WithEvents PicMic As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAmazonFR As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBuzzFilFR As System.Windows.Forms.PictureBox
+    Friend WithEvents PicCdiscountFR As System.Windows.Forms.PictureBox
+    Friend WithEvents PicEbayFR As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuCustom5Name As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MenuCustom5Notes As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom5Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom5Remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip10 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCustom10URL As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator37 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom10Name As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MenuCustom10Notes As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator38 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom10Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator39 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom10Remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip9 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem93 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCustom9URL As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom9Name As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MenuCustom9Notes As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom9Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator36 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom9Remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip8 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCustom8URL As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom8Name As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MenuCustom8Notes As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom8Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom8Remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip7 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem87 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCustom7URL As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom7Name As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MenuCustom7Notes As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom7Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom7Remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip6 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCustom6URL As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuCustom6Name As System.Windows.Forms.ToolStripTextBox
+End Class
