@@ -406,7 +406,7 @@ Partial Public Class Main
     ''' <summary>
     ''' This routine has no Handles clause, so no picture is bound to it here.
     ''' </summary>
-    Private Sub PicReddit_Click(sender As Object, e As EventArgs)
+    Private Sub PicReddit_Click(sender As Object, e As EventArgs) Handles PicReddit.Click
         reddit()
     End Sub
     Private Sub twitter()
@@ -439,7 +439,7 @@ Partial Public Class Main
     ''' <summary>
     ''' This routine has no Handles clause, so no picture is bound to it here.
     ''' </summary>
-    Private Sub PicNetflix_Click(sender As Object, e As EventArgs)
+    Private Sub PicNetflix_Click(sender As Object, e As EventArgs) Handles PicNetflix.Click
         netflix()
     End Sub
 

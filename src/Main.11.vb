@@ -650,7 +650,7 @@ Partial Public Class Main
         lblCustom4.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom5_Click(sender As Object, e As MouseEventArgs)
+    Private Sub lblCustom5_Click(sender As Object, e As MouseEventArgs) Handles lblCustom5.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom5.Text)) = "" Or Trim(LCase(lblCustom5.Text)) = "web5" Then Exit Sub
@@ -664,15 +664,15 @@ Partial Public Class Main
         Call HideMe()
     End Sub
 
-    Private Sub lblCustom5_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom5_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCustom5.MouseEnter
         lblCustom5.ForeColor = enterColor
     End Sub
 
-    Private Sub lblCustom5_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom5_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCustom5.MouseLeave
         lblCustom5.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom6_Click(sender As Object, e As MouseEventArgs)
+    Private Sub lblCustom6_Click(sender As Object, e As MouseEventArgs) Handles lblCustom6.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom6.Text)) = "" Or Trim(LCase(lblCustom6.Text)) = "web6" Then Exit Sub
@@ -686,15 +686,15 @@ Partial Public Class Main
         Call HideMe()
     End Sub
 
-    Private Sub lblCustom6_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom6_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCustom6.MouseEnter
         lblCustom6.ForeColor = enterColor
     End Sub
 
-    Private Sub lblCustom6_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom6_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCustom6.MouseLeave
         lblCustom6.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom7_Click(sender As Object, e As MouseEventArgs)
+    Private Sub lblCustom7_Click(sender As Object, e As MouseEventArgs) Handles lblCustom7.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom7.Text)) = "" Or Trim(LCase(lblCustom7.Text)) = "web7" Then Exit Sub
@@ -708,15 +708,15 @@ Partial Public Class Main
         Call HideMe()
     End Sub
 
-    Private Sub lblCustom7_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom7_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCustom7.MouseEnter
         lblCustom7.ForeColor = enterColor
     End Sub
 
-    Private Sub lblCustom7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCustom7.MouseLeave
         lblCustom7.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom8_Click(sender As Object, e As MouseEventArgs)
+    Private Sub lblCustom8_Click(sender As Object, e As MouseEventArgs) Handles lblCustom8.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom8.Text)) = "" Or Trim(LCase(lblCustom8.Text)) = "web8" Then Exit Sub

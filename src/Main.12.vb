@@ -15,19 +15,20 @@ Partial Public Class Main
     ''' Used as the limit of 91 on the custom URL hint counter cnt91.
     ''' </summary>
     Const VK_LWIN As Integer = 91
+    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer)
 
     Friend WithEvents lblCustom10 As System.Windows.Forms.Label
     Friend WithEvents lblCustom9 As System.Windows.Forms.Label
 
-    Private Sub lblCustom8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblCustom8.MouseEnter
         Me.lblCustom8.ForeColor = enterColor
     End Sub
 
-    Private Sub lblCustom8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblCustom8.MouseLeave
         Me.lblCustom8.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom9_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblCustom9_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCustom9.MouseUp
         ' Errors from Process.Start are ignored, so the name is still spoken and HideMe still runs
         ' when the launch fails.
         On Error Resume Next
@@ -45,15 +46,15 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub lblCustom9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblCustom9.MouseEnter
         Me.lblCustom9.ForeColor = enterColor
     End Sub
 
-    Private Sub lblCustom9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblCustom9.MouseLeave
         Me.lblCustom9.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblCustom10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCustom10.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         ' Same rule as slot 9: an empty label or "web10" means the slot is unset.
@@ -67,11 +68,11 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub lblCustom10_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom10_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblCustom10.MouseEnter
         Me.lblCustom10.ForeColor = enterColor
     End Sub
 
-    Private Sub lblCustom10_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblCustom10_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblCustom10.MouseLeave
         Me.lblCustom10.ForeColor = leaveColor
     End Sub
 
@@ -84,18 +85,18 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub PicAmazonMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicAmazonMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicAmazonMX.Click
         amazonMexico()
     End Sub
 
-    Private Sub PicDebateMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicDebateMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicDebateMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Debate.com.mx")
         speak("el Debate")
         HideMe()
     End Sub
 
-    Private Sub PicEluniversalMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicEluniversalMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicEluniversalMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Eluniversal.com.mx")
         speak("El universal")
@@ -110,11 +111,11 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub PicGoogleMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicGoogleMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicGoogleMX.Click
         googleMexico()
     End Sub
 
-    Private Sub PicMercadolibreMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicMercadolibreMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicMercadolibreMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Mercadolibre.com.mx")
         speak("Mercadolibre")
@@ -126,7 +127,7 @@ Partial Public Class Main
     ''' <summary>
     ''' This handler opens and announces Linio.
     ''' </summary>
-    Private Sub PicMileroticosMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicMileroticosMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicLinioMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Linio.com.mx")
         speak("Linio")
@@ -134,35 +135,35 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub PicReimageplusMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicReimageplusMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicReimageplusMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Reimageplus.com")
         speak("Re-image")
         HideMe()
     End Sub
 
-    Private Sub PicSegundamanoMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicSegundamanoMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSegundamanoMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Segundamano.mx")
         speak("Segundamano")
         HideMe()
     End Sub
 
-    Private Sub PicSopitasMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicSopitasMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSopitasMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Sopitas.com")
         speak("Sopitas")
         HideMe()
     End Sub
 
-    Private Sub PicUnamMX_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicUnamMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicUnamMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Unam.mx")
         speak("unam")
         HideMe()
     End Sub
 
-    Private Sub PicAbrilBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicAbrilBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicAbrilBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Abril.com.br")
         speak("Abril")
@@ -170,14 +171,14 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub PicAmericanasBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicAmericanasBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicAmericanasBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Americanas.com.br ")
         speak("Americanas")
         HideMe()
     End Sub
 
-    Private Sub PicCaixaBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicCaixaBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicCaixaBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Caixa.gov.br ")
         speak("Caixa")
@@ -185,7 +186,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub PicFatosdesconhecidosBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicFatosdesconhecidosBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicFatosdesconhecidosBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Fatosdesconhecidos.com.br")
         ' The spoken strings are spelled for the speech synthesizer rather than for display, such
@@ -194,7 +195,7 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub PicGloboBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicGloboBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicGloboBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Globo.com")
         speak("Globo")
@@ -208,25 +209,25 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub PicGoogleBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicGoogleBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicGoogleBR.Click
         googleBrazil()
     End Sub
 
-    Private Sub PicMercadolivreBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicMercadolivreBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicMercadolivreBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Mercadolivre.com.br")
         speak("Mercado livre")
         HideMe()
     End Sub
 
-    Private Sub PicOlxBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicOlxBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicOlxBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Olx.com.br")
         speak("O L X")
         HideMe()
     End Sub
 
-    Private Sub PicReclameaquiBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicReclameaquiBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicReclameaquiBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Reclameaqui.com.br ")
         ' Spelled to steer the synthesizer's pronunciation of the site name.
@@ -234,7 +235,7 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub PicUolBR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicUolBR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicUolBR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Uol.com.br ")
         ' Spacing the letters makes the synthesizer read the name letter by letter.
@@ -398,7 +399,7 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub PicInstagram_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicInstagram_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicInstagram.Click
         instagram()
     End Sub
 
@@ -428,7 +429,7 @@ Partial Public Class Main
     ''' Timer2 is stopped first, and ContextCountryShow runs before selectCountry, so the country
     ''' item is selected only after that call.
     ''' </summary>
-    Private Sub PicEarth_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PicEarth_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicEarth.MouseUp
         Timer2.Enabled = False
         ContextCountryShow()
         selectCountry()

@@ -341,43 +341,43 @@ Partial Public Class Main
         amazon()
     End Sub
 
-    Private Sub PicABCau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicABCau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicABCau.Click
         ABCau()
     End Sub
 
-    Private Sub PicBOMau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicBOMau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBOMau.Click
         BOMau()
     End Sub
 
-    Private Sub PicCommBankAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicCommBankAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicCommBankAU.Click
         CommBankAU()
     End Sub
 
-    Private Sub PicDiplyAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicDiplyAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicDiplyAU.Click
         DiplyAU()
     End Sub
 
-    Private Sub PicGumtreeAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicGumtreeAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicGumtreeAU.Click
         GumtreeAU()
     End Sub
 
-    Private Sub PicNewsAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicNewsAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicNewsAU.Click
         NewsAU()
     End Sub
 
-    Private Sub PicRealEstateAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicRealEstateAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicRealEstateAU.Click
         RealEstateAU()
     End Sub
 
-    Private Sub PicSeekAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicSeekAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSeekAU.Click
         SeekAU()
     End Sub
 
-    Private Sub PicSMHau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicSMHau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSMHau.Click
         SMHau()
     End Sub
 
-    Private Sub PicLADbibleAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicLADbibleAU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicLADbibleAU.Click
         LADbibleAU()
     End Sub
 

@@ -95,7 +95,7 @@ Partial Public Class Main
         lblMyTools.Visible = False
     End Sub
 
-    Private Sub PicEarthRotate_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicEarthRotate_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicEarthRotate.MouseEnter
         RotateEarthNo()
     End Sub
 

@@ -158,6 +158,9 @@ Partial Public Class Main
 #Region " Move Form "
     Dim lastleft = 0
     Dim lasttop = 32
+    Dim drag = False
+    Dim mousex = 0
+    Dim mousey = 0
 #End Region
 
 #Region " Colors "
@@ -166,6 +169,7 @@ Partial Public Class Main
     ''' FromArgb with three values makes a fully opaque gray, with alpha 255.
     ''' </summary>
     Dim leaveColor = Color.FromArgb(64, 64, 64)
+    Dim colorValue
 #End Region
 #End Region
 
