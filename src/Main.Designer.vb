@@ -1320,8 +1320,7 @@ Partial Class Main
         '
         'Main
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(152, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(154, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(647, 308)
         Me.Controls.Add(Me.PicBanksUSA)
