@@ -448,6 +448,7 @@ Partial Public Class Main
   End Sub
 
   Private Sub discoveringant()
+    On Error Resume Next
     Process.Start("www.discoveringantarctica.org.uk")
     speak("discovering antarctica")
     HideMe()
@@ -468,6 +469,7 @@ Partial Public Class Main
   End Sub
 
   Private Sub southpole()
+    On Error Resume Next
     Process.Start("www.south-pole.com")
     speak("south pole")
     HideMe()

@@ -198,7 +198,7 @@ Partial Public Class Main
             ElseIf MyCountry = "AU" Then
                 Call AllNo()
                 Call AustraliaYes()
-            ElseIf MyCountry = "UK" Then
+            ElseIf MyCountry = "GB" Then
                 Call AllNo()
                 Call GreatBritainYes()
             ElseIf MyCountry = "C" Then
