@@ -166,12 +166,17 @@ Public NotInheritable Class App
         Raise(control, "OnMouseUp", New MouseEventArgs(button, 1, 1, 1, 0))
     End Sub
 
+    ''' <summary>A mouse button released on a menu item whose handler is on MouseUp.</summary>
+    Public Shared Sub MouseUp(item As ToolStripItem, Optional button As MouseButtons = MouseButtons.Left)
+        Raise(item, "OnMouseUp", New MouseEventArgs(button, 1, 1, 1, 0))
+    End Sub
+
     Public Shared Sub MouseEnter(control As Control)
         Raise(control, "OnMouseEnter", EventArgs.Empty)
     End Sub
 
-    Private Shared Sub Raise(control As Control, method As String, args As EventArgs)
-        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
+    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
         Pump(50)
     End Sub
 
