@@ -403,9 +403,6 @@ Partial Public Class Main
         speak("reddit")
         HideMe()
     End Sub
-    ''' <summary>
-    ''' This routine has no Handles clause, so no picture is bound to it here.
-    ''' </summary>
     Private Sub PicReddit_Click(sender As Object, e As EventArgs) Handles PicReddit.Click
         reddit()
     End Sub
@@ -436,9 +433,6 @@ Partial Public Class Main
         HideMe()
 
     End Sub
-    ''' <summary>
-    ''' This routine has no Handles clause, so no picture is bound to it here.
-    ''' </summary>
     Private Sub PicNetflix_Click(sender As Object, e As EventArgs) Handles PicNetflix.Click
         netflix()
     End Sub
