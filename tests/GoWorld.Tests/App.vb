@@ -175,7 +175,8 @@ Public NotInheritable Class App
         Raise(control, "OnMouseEnter", EventArgs.Empty)
     End Sub
 
-    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
+    ''' <summary>Raises one of a control's or menu item's own events, as the user's action does.</summary>
+    Public Shared Sub Raise(target As Object, method As String, args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
         Pump(50)
     End Sub

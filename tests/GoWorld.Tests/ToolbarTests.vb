@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports GoWorld.My
 
 ''' <summary>
@@ -125,9 +124,9 @@ Public Class ToolbarTests
         App.Run(Sub()
                     Dim main = App.Start()
                     Cursor.Position = New Point(main.Left + 100, main.Top + 5)
-                    Mouse(main.PicTopBar, "OnMouseDown")
+                    App.Raise(main.PicTopBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                     Cursor.Position = New Point(main.Left + 150, main.Top + 105)
-                    Mouse(main.PicTopBar, "OnMouseMove")
+                    App.Raise(main.PicTopBar, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                     App.MouseUp(main.PicTopBar)
                     Assert.Equal(New Point(366, 164), main.Location)
                     main.Top = -40
@@ -136,10 +135,5 @@ Public Class ToolbarTests
                     App.MouseUp(main.lblBottom)
                     Assert.Equal(New Point(366, 164), main.Location)
                 End Sub)
-    End Sub
-
-    Private Shared Sub Mouse(control As Control, method As String)
-        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(control, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
-        App.Pump(50)
     End Sub
 End Class
