@@ -968,11 +968,18 @@ Partial Public Class Main
 
     ' ==================  USA procedure      ========================
 
+    ' True while a GO routine runs. Its DoEvents calls let a click or a spoken command start
+    ' another country meanwhile; that pick is dropped, so the logos and the saved code stay
+    ' those of the country being shown.
+    Dim CountryBusy As Boolean
+
     Private Sub GOworld()
         ' With Resume Next, a failing step does not stop the ones after it. The logos are still
         ' cleared and shown, and the country code is still written, even if an earlier call
         ' raises.
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
 
         ' The steps run in order: stop the old output, greet, clear every country's logos, then
         ' show the new set. Running AllNo before WorldYes means no logos from a previously chosen
@@ -994,6 +1001,7 @@ Partial Public Class Main
         ' written only after the whole logo sequence has returned. A new country needs a letter
         ' not already used.
         WriteMe("Country.txt", "W")
+        CountryBusy = False
 
 
     End Sub
@@ -1002,6 +1010,8 @@ Partial Public Class Main
         ' Same order and error handling as GOworld. Only the greeting, the code letter and the Yes
         ' routine differ.
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
 
         RotateEarth()
         QuietBoth()
@@ -1013,12 +1023,15 @@ Partial Public Class Main
         Application.DoEvents()
         USAYes()
         WriteMe("Country.txt", "U")
+        CountryBusy = False
 
 
     End Sub
     Private Sub GObrazil()
         ' Same pattern as GOusa, but the pause before the logos is 1200 rather than 1000.
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
 
         RotateEarth()
         QuietBoth()
@@ -1032,6 +1045,7 @@ Partial Public Class Main
         Application.DoEvents()
         BrazilYes()
         WriteMe("Country.txt", "B")
+        CountryBusy = False
 
     End Sub
 End Class

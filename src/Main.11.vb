@@ -22,6 +22,8 @@ Partial Public Class Main
         ' Every step below runs even if an earlier one fails. A failed save in WriteMe still
         ' leaves the greeting shown and AustraliaYes called. All the Go subs share this behaviour.
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         ' This string goes to speak and is spelled for pronunciation, while the TextBox shows the
@@ -38,14 +40,17 @@ Partial Public Class Main
         If swShowMe = "n" Then ShowMe()
         Call Sleep(1000)
         ' DoEvents handles the messages queued during the pause, so the new TextBox text is
-        ' painted before AustraliaYes runs. It also lets a click that arrived meanwhile start
-        ' another Go sub before this one has finished.
+        ' painted before AustraliaYes runs. A click that arrived meanwhile reaches another Go sub,
+        ' which returns at once while CountryBusy is set.
         Application.DoEvents()
         Call AustraliaYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GoAntarctica()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Antarctica. hello")
@@ -56,10 +61,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call AntarcticaYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GoCanada()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Canada. hello, bohn jeur")
@@ -70,10 +78,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call CanadaYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GoGreatBritain()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Great Britain. Ello Guvna")
@@ -84,10 +95,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call GreatBritainYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GoNetherlands()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Netherlands. hoy")
@@ -98,10 +112,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call NetherlandsYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GOchina()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("China. nin how")
@@ -114,11 +131,14 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call ChinaYes()
+        CountryBusy = False
 
     End Sub
 
     Private Sub GOindia()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("India. namastay")
@@ -131,11 +151,14 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call indiaYes()
+        CountryBusy = False
 
     End Sub
 
     Private Sub GOjapan()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Japan. Kon'nichiwa")
@@ -146,11 +169,14 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call JapanYes()
+        CountryBusy = False
 
     End Sub
 
     Private Sub GOgermany()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Germany. hallo")
@@ -161,10 +187,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call GermanyYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GOfrance()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("France. bohn jeur")
@@ -175,10 +204,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call FranceYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GOitaly()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Italy. Ciao")
@@ -189,10 +221,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call ItalyYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GOrussia()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Russia. Proshchay")
@@ -203,10 +238,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call RussiaYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GOspain()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Spain. Hola")
@@ -217,10 +255,13 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call SpainYes()
+        CountryBusy = False
     End Sub
 
     Private Sub GOMexico()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Mexico. Hola")
@@ -231,11 +272,14 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call MexicoYes()
+        CountryBusy = False
     End Sub
 
 
     Private Sub GONigeria()
         On Error Resume Next
+        If CountryBusy Then Exit Sub
+        CountryBusy = True
         RotateEarth()
         QuietBoth()
         Call speak("Nigeria. Bawoni ")
@@ -246,6 +290,7 @@ Partial Public Class Main
         Call Sleep(1000)
         Application.DoEvents()
         Call NigeriaYes()
+        CountryBusy = False
     End Sub
     Private Sub amazonItaly()
         On Error Resume Next

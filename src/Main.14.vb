@@ -171,7 +171,7 @@ Partial Public Class Main
             Process.Start("https://en.wikipedia.org")
             speak("wikipedia")
         Else
-            Process.Start("https://en.wikipedia.org/wiki/" + (TextBox.Text))
+            Process.Start("https://en.wikipedia.org/wiki/" + Uri.EscapeDataString(TextBox.Text))
             speak("searching , " + TextBox.Text)
         End If
         HideMe()
@@ -202,10 +202,10 @@ Partial Public Class Main
         ' Typing waits until Sleep returns so the page can come up first. The form is hidden
         ' before this, so the browser can take focus.
         Sleep(4000)
-        ' SendKeys treats + ^ % ~ and the various brackets as key codes, so a query containing
-        ' them is sent as key combinations rather than literal text. The keys go to whichever
-        ' window has focus at this moment, not necessarily the browser's search box.
-        SendKeys.Send(TextBox.Text)
+        ' SendKeys treats + ^ % ~ and the various brackets as key codes, so each of them is put
+        ' in braces to be typed as itself. The keys go to whichever window has focus at this
+        ' moment, not necessarily the browser's search box.
+        SendKeys.Send(Regex.Replace(TextBox.Text, "[+^%~(){}\[\]]", "{$0}"))
     End Sub
 
     ''' <summary>
@@ -226,7 +226,7 @@ Partial Public Class Main
         Application.DoEvents()
         HideMe()
         Sleep(4000)
-        SendKeys.Send(TextBox.Text)
+        SendKeys.Send(Regex.Replace(TextBox.Text, "[+^%~(){}\[\]]", "{$0}"))
     End Sub
     Private Sub btnBing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBing.Click
         bing()

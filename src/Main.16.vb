@@ -117,6 +117,11 @@ Partial Public Class Main
         If LCase(Trim(ContextMyMailURL.Text)) = "mail.google.com" Then
             Process.Start("https://mail.google.com")
             speak("google mail")
+        ElseIf ContextMyMailURL.Text.Contains("://") Then
+            Process.Start(ContextMyMailURL.Text)
+        ElseIf ContextMyMailURL.Text.Split("/"c)(0).Split("."c).Length > 2 Then
+            ' A host that already has a subdomain, such as mail.yahoo.com, gets no "www.".
+            Process.Start("https://" + ContextMyMailURL.Text)
         Else
             Process.Start("www." + ContextMyMailURL.Text)
         End If

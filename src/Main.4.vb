@@ -193,9 +193,10 @@ Partial Public Class Main
     Public Sub ShowDeskTop()
         On Error Resume Next
         ' Win plus M (virtual key &H4D) minimizes all windows. Flag 2 is the key-up event that
-        ' releases Win.
+        ' releases M, then Win.
         keybd_event(VK_LWIN, 0, 0, 0)
         keybd_event(&H4D, 0, 0, 0)
+        keybd_event(&H4D, 0, 2, 0)
         keybd_event(VK_LWIN, 0, 2, 0)
     End Sub
 

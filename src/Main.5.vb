@@ -74,6 +74,7 @@ Partial Public Class Main
         Try
             Diagnostics.Process.Start(HomeDrive & "\Program Files\GreenTree Applications\FLV.com FLV Downloader\flvcomdownloader.exe")
             speak("F L V, Downloader ")
+            HideMe()
             Exit Sub
         Catch ex As Exception
             speak(msg)

@@ -108,14 +108,14 @@ Public Class Notes
     End Sub
 
     ''' <summary>
-    ''' Sets swURL to 1 when xxx contains a listed suffix anywhere. The "@" and space tests read
-    ''' MySelectedText, not xxx.
+    ''' Sets swURL to 1 when xxx, the lower-case form of MySelectedText, holds no "@" or space and
+    ''' contains a listed suffix anywhere. MySelectedText then gets "www." unless it has a prefix.
     ''' </summary>
     Private Sub CheckURL(ByVal xxx)
         On Error Resume Next
         swURL = 0
-        If MySelectedText.Contains("@") Then Exit Sub
-        If MySelectedText.Contains(" ") Then Exit Sub
+        If xxx.Contains("@") Then Exit Sub
+        If xxx.Contains(" ") Then Exit Sub
 
         ' The first match wins. ".co" also matches any text that contains ".com" or ".co".
         If xxx.contains(".com") Then
@@ -171,7 +171,7 @@ Public Class Notes
         If xxx.StartsWith("www.") Then Exit Sub
         If xxx.StartsWith("http://") Then Exit Sub
         If xxx.StartsWith("https://") Then Exit Sub
-        MySelectedText = "www." & xxx
+        MySelectedText = "www." & MySelectedText
     End Sub
 
     Public Sub WriteNotes()
@@ -187,13 +187,15 @@ Public Class Notes
     End Sub
     Private Sub GOURL()
         On Error Resume Next
-        CheckURL(txtURL.Text)
+        MySelectedText = txtURL.Text
+        CheckURL(LCase(txtURL.Text))
         If txtURL.Text = "" Or swURL = 0 Then
             Main.speak("a valid URL has not been entered")
             Exit Sub
         End If
-        ' The text is passed to the shell, which opens the default browser for the address.
-        Process.Start(txtURL.Text)
+        ' The address, with "www." where it had no prefix, is passed to the shell, which opens
+        ' the default browser for it.
+        Process.Start(MySelectedText)
         Main.speak("go")
     End Sub
     Private Sub btnQM_Click(sender As System.Object, e As System.EventArgs) Handles btnQM.Click

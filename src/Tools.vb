@@ -90,8 +90,9 @@ Public Class Tools
         ' Deleting the old copy first makes the backup mirror the current folder. When no copy
         ' exists yet, the delete error is skipped by On Error Resume Next.
         My.Computer.FileSystem.DeleteDirectory(Main.ApplicationData & "\GoWorldDataCOPY", Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Err.Clear()
         My.Computer.FileSystem.CopyDirectory(Main.ApplicationData & "\GoWorldData", Main.ApplicationData & "\GoWorldDataCOPY", True)
-        Main.speak("backup copy complete.")
+        If Err.Number = 0 Then Main.speak("backup copy complete.") Else Main.speak("backup copy failed.")
         Label1.Focus()
     End Sub
 
@@ -108,8 +109,9 @@ Public Class Tools
         My.Computer.FileSystem.CopyDirectory(Main.ApplicationData & "\GoWorldDataCOPY", Main.ApplicationData & "\GoWorldData", True)
 
         ' Reloads so the program uses the restored data instead of what it already had in memory.
+        Dim failed = Err.Number <> 0
         Main.LoadNotesSettings()
-        Main.speak("restore from backup copy complete.")
+        If failed Then Main.speak("restore from backup copy failed.") Else Main.speak("restore from backup copy complete.")
         Label1.Focus()
     End Sub
 

@@ -8,7 +8,16 @@ Public Class CountryTests
     Public Sub GoingToACountryGreetsShowsOnlyItsLogosAndSavesIt()
         App.Run(Sub()
                     Dim main = App.Start()
+                    ' A pick made while France's logos still appear is dropped.
+                    Dim pick As New Timer() With {.Interval = 300}
+                    AddHandler pick.Tick, Sub()
+                                              pick.Stop()
+                                              main.ToolStripGOchina.PerformClick()
+                                          End Sub
+                    pick.Start()
                     main.ToolStripGOfrance.PerformClick()
+                    Assert.Equal("F", App.Read("Country.txt"))
+                    Assert.Empty(App.Logos(main).Intersect(China))
                     main.ToolStripGOchina.PerformClick()
                     Assert.True(App.Said("china. nin how"))
                     Assert.Equal("Nín hǎo (Hello)", main.TextBox.Text)

@@ -19,6 +19,11 @@ Public Class NotesTests
                     notes.btnGOURL.PerformClick()
                     Assert.True(App.Said("go"))
                     Assert.True(main.Top < 0)
+                    notes.TextBoxMyNotes.Select(0, 8)
+                    App.MouseUp(notes.TextBoxMyNotes)
+                    notes.txtURL.Text = "trucks.com"
+                    notes.btnGOURL.PerformClick()
+                    Assert.True(App.WaitFor(Function() App.Spoken().Where(Function(s) s = "go").Count() = 2))
                     notes.btnHide2.PerformClick()
                     Assert.False(notes.Visible)
                     Assert.Equal("call Pat, see trucks.com", App.Read("MyNotes.txt"))
@@ -31,6 +36,7 @@ Public Class NotesTests
     ''' </summary>
     <Theory>
     <InlineData("trucks.com", "www.trucks.com")>
+    <InlineData("Trucks.com/Path", "www.Trucks.com/Path")>
     <InlineData("www.trucks.org", "www.trucks.org")>
     <InlineData("http://trucks.net", "http://trucks.net")>
     <InlineData("https://trucks.tv", "https://trucks.tv")>

@@ -23,6 +23,15 @@ Public Class ToolsTests
                     Assert.True(App.Said("restore from backup copy complete."))
                     Assert.Equal("Trucks", App.Read("Custom3Name.txt"))
                     Assert.Equal("Trucks", main.lblCustom3.Text)
+                    Directory.CreateDirectory(Path.Combine(App.Data, "Extra.txt"))
+                    File.WriteAllText(Path.Combine(App.Data & "COPY", "Extra.txt"), "x")
+                    tools.btnCopy2.PerformClick()
+                    Assert.True(App.Said("restore from backup copy failed."))
+                    Directory.Delete(App.Data & "COPY", True)
+                    File.WriteAllText(App.Data & "COPY", "x")
+                    tools.btnCopy1.PerformClick()
+                    Assert.True(App.Said("backup copy failed."))
+                    File.Delete(App.Data & "COPY")
                 End Sub)
     End Sub
 End Class
