@@ -955,8 +955,8 @@ Partial Public Class Main
 
         System.Windows.Forms.Application.DoEvents()
 
-        PicCreditAgticoleFR.Top = CountryTop
-        PicCreditAgticoleFR.Visible = True
+        PicCreditAgricoleFR.Top = CountryTop
+        PicCreditAgricoleFR.Visible = True
 
         Sleep(delay)
 
@@ -992,7 +992,7 @@ Partial Public Class Main
         PicLebonCoinFR.Visible = False
         PicOrangeFR.Visible = False
         PicSfrFR.Visible = False
-        PicCreditAgticoleFR.Visible = False
+        PicCreditAgricoleFR.Visible = False
         PicOpen1FR.Visible = False
         PicOpen2FR.Visible = False
 

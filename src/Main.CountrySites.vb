@@ -494,35 +494,26 @@ Partial Public Class Main
         speak("Baidu")
         HideMe()
     End Sub
-    Private Sub picCtrip_Click(sender As Object, e As EventArgs) Handles pic360CH.Click
+    Private Sub pic360CH_Click(sender As Object, e As EventArgs) Handles pic360CH.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.360.com")
         speak("3 60")
         HideMe()
     End Sub
 
-    ''' <summary>
-    ''' Bound to picWeiboCH through Handles; the routine name refers to a different site.
-    ''' </summary>
-    Private Sub picDianPing_Click(sender As Object, e As EventArgs) Handles picWeiboCH.Click
+    Private Sub picWeiboCH_Click(sender As Object, e As EventArgs) Handles picWeiboCH.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Weibo.com")
         speak("weibo")
         HideMe()
     End Sub
-    ''' <summary>
-    ''' Bound to picSohuCH through Handles; the routine name refers to a different site.
-    ''' </summary>
-    Private Sub picIfEng_Click(sender As Object, e As EventArgs) Handles picSohuCH.Click
+    Private Sub picSohuCH_Click(sender As Object, e As EventArgs) Handles picSohuCH.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Sohu.com")
         speak("Sohu")
         HideMe()
     End Sub
-    ''' <summary>
-    ''' Bound to picTmallCH through Handles; the routine name refers to a different site.
-    ''' </summary>
-    Private Sub picJingDong_Click(sender As Object, e As EventArgs) Handles picTmallCH.Click
+    Private Sub picTmallCH_Click(sender As Object, e As EventArgs) Handles picTmallCH.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Tmall.com")
         speak("T mall")
@@ -593,7 +584,7 @@ Partial Public Class Main
     ''' Handles PicAmazonIN and passes the work to amazonIndia, so the URL and the spoken name live
     ''' in one place.
     ''' </summary>
-    Private Sub PicAmazonBank_Click(sender As Object, e As EventArgs) Handles PicAmazonIN.Click
+    Private Sub PicAmazonIN_Click(sender As Object, e As EventArgs) Handles PicAmazonIN.Click
         amazonIndia()
 
     End Sub
@@ -611,13 +602,10 @@ Partial Public Class Main
         HideMe()
 
     End Sub
-    Private Sub PicGoogle_Click(sender As Object, e As EventArgs) Handles PicGoogleIN.Click
+    Private Sub PicGoogleIN_Click(sender As Object, e As EventArgs) Handles PicGoogleIN.Click
         googleIndia()
     End Sub
-    ''' <summary>
-    ''' Bound to PicStackOverflowIN; the routine name refers to a different site.
-    ''' </summary>
-    Private Sub PicNDTV_Click(sender As Object, e As EventArgs) Handles PicStackOverflowIN.Click
+    Private Sub PicStackOverflowIN_Click(sender As Object, e As EventArgs) Handles PicStackOverflowIN.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.stackoverflow.com")
         speak("stack overflow")
@@ -635,10 +623,7 @@ Partial Public Class Main
         speak("pay TM")
         HideMe()
     End Sub
-    ''' <summary>
-    ''' Bound to PicIciciBankIN; the routine name refers to a different site.
-    ''' </summary>
-    Private Sub PicQuitr_Click(sender As Object, e As EventArgs) Handles PicIciciBankIN.Click
+    Private Sub PicIciciBankIN_Click(sender As Object, e As EventArgs) Handles PicIciciBankIN.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.icicibank.com")
         speak("ICICI bank ")
@@ -709,14 +694,14 @@ Partial Public Class Main
         HideMe()
 
     End Sub
-    Private Sub PicLiveDoor_Click(sender As Object, e As EventArgs) Handles PicLiveDoorJ.Click
+    Private Sub PicLiveDoorJ_Click(sender As Object, e As EventArgs) Handles PicLiveDoorJ.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Livedoor.jp ")
         speak("live door")
         HideMe()
 
     End Sub
-    Private Sub PicRakuten_Click(sender As Object, e As EventArgs) Handles PicRakutenJ.Click
+    Private Sub PicRakutenJ_Click(sender As Object, e As EventArgs) Handles PicRakutenJ.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Rakuten.co.jp")
         speak("raa ku ten")
@@ -909,10 +894,9 @@ Partial Public Class Main
 
     End Sub
     ''' <summary>
-    ''' Bound to PicCreditAgticoleFR and opens credit-agricole.fr. The control name is spelled as
-    ''' declared and must match it exactly for Handles to bind.
+    ''' Bound to PicCreditAgricoleFR and opens credit-agricole.fr.
     ''' </summary>
-    Private Sub PicZoneTelechargement_Click(sender As Object, e As EventArgs) Handles PicCreditAgticoleFR.Click
+    Private Sub PicCreditAgricoleFR_Click(sender As Object, e As EventArgs) Handles PicCreditAgricoleFR.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.credit-agricole.fr")
         speak("credit agricole")

@@ -136,7 +136,7 @@ Partial Public Class Main
         dragUp()
     End Sub
 
-    Private Sub lblVersionr_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblVersion.MouseDown
+    Private Sub lblVersion_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblVersion.MouseDown
         dragDown()
     End Sub
 
@@ -241,7 +241,7 @@ Partial Public Class Main
         Ummy()
     End Sub
 
-    Private Sub MenuFLVdownloader_Click_1(sender As Object, e As System.EventArgs) Handles MenuFLVdownloader.Click
+    Private Sub MenuFLVdownloader_Click(sender As Object, e As System.EventArgs) Handles MenuFLVdownloader.Click
         FLV()
     End Sub
 

@@ -6,7 +6,7 @@ Partial Class Main
     Friend WithEvents PicLebonCoinFR As System.Windows.Forms.PictureBox
     Friend WithEvents PicOrangeFR As System.Windows.Forms.PictureBox
     Friend WithEvents PicSfrFR As System.Windows.Forms.PictureBox
-    Friend WithEvents PicCreditAgticoleFR As System.Windows.Forms.PictureBox
+    Friend WithEvents PicCreditAgricoleFR As System.Windows.Forms.PictureBox
     Friend WithEvents ContextCountries As System.Windows.Forms.ContextMenuStrip
 
     Friend WithEvents PicUnicreditIT As System.Windows.Forms.PictureBox

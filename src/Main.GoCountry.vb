@@ -512,7 +512,7 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub PicInstagramES_Click(sender As Object, e As EventArgs) Handles PicElCorteInglesES.Click
+    Private Sub PicElCorteInglesES_Click(sender As Object, e As EventArgs) Handles PicElCorteInglesES.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Elcorteingles.es")
         Call speak("el corte inglaze")
@@ -547,7 +547,7 @@ Partial Public Class Main
     ''' This is wired to MouseUp so the buttons can be told apart. Left reads the clipboard, right
     ''' speaks the help text, and any other button does nothing.
     ''' </summary>
-    Private Sub PicSpeaker_Click(sender As Object, e As MouseEventArgs) Handles PicSpeaker.MouseUp
+    Private Sub PicSpeaker_MouseUp(sender As Object, e As MouseEventArgs) Handles PicSpeaker.MouseUp
 
         Select Case e.Button
             Case MouseButtons.Left
@@ -585,7 +585,7 @@ Partial Public Class Main
     ''' other than left returns at once. Unlike labels 2 to 8, this label decides whether it is
     ''' configured from the URL box, not from its own caption.
     ''' </summary>
-    Private Sub lblCustom1_Click(sender As Object, e As MouseEventArgs) Handles lblCustom1.MouseUp
+    Private Sub lblCustom1_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom1.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         ' The test is case sensitive and matches anywhere in the text. A real host containing the
@@ -619,7 +619,7 @@ Partial Public Class Main
     ''' instead of the URL box. An empty or blank caption, or the default "web2" in any case and
     ''' with any surrounding spaces, does nothing even when the URL box holds a host.
     ''' </summary>
-    Private Sub lblCustom2_Click(sender As Object, e As MouseEventArgs) Handles lblCustom2.MouseUp
+    Private Sub lblCustom2_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom2.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom2.Text)) = "" Or Trim(LCase(lblCustom2.Text)) = "web2" Then
@@ -649,7 +649,7 @@ Partial Public Class Main
     ''' This follows the lblCustom2 rules with "web3" as the default caption. Labels 4 to 8 repeat
     ''' the pattern with their own numbers.
     ''' </summary>
-    Private Sub lblCustom3_Click(sender As Object, e As MouseEventArgs) Handles lblCustom3.MouseUp
+    Private Sub lblCustom3_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom3.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom3.Text)) = "" Or Trim(LCase(lblCustom3.Text)) = "web3" Then Exit Sub
@@ -671,7 +671,7 @@ Partial Public Class Main
         lblCustom3.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom4_Click(sender As Object, e As MouseEventArgs) Handles lblCustom4.MouseUp
+    Private Sub lblCustom4_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom4.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom4.Text)) = "" Or Trim(LCase(lblCustom4.Text)) = "web4" Then
@@ -695,7 +695,7 @@ Partial Public Class Main
         lblCustom4.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom5_Click(sender As Object, e As MouseEventArgs) Handles lblCustom5.MouseUp
+    Private Sub lblCustom5_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom5.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom5.Text)) = "" Or Trim(LCase(lblCustom5.Text)) = "web5" Then Exit Sub
@@ -717,7 +717,7 @@ Partial Public Class Main
         lblCustom5.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom6_Click(sender As Object, e As MouseEventArgs) Handles lblCustom6.MouseUp
+    Private Sub lblCustom6_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom6.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom6.Text)) = "" Or Trim(LCase(lblCustom6.Text)) = "web6" Then Exit Sub
@@ -739,7 +739,7 @@ Partial Public Class Main
         lblCustom6.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom7_Click(sender As Object, e As MouseEventArgs) Handles lblCustom7.MouseUp
+    Private Sub lblCustom7_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom7.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom7.Text)) = "" Or Trim(LCase(lblCustom7.Text)) = "web7" Then Exit Sub
@@ -761,7 +761,7 @@ Partial Public Class Main
         lblCustom7.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom8_Click(sender As Object, e As MouseEventArgs) Handles lblCustom8.MouseUp
+    Private Sub lblCustom8_MouseUp(sender As Object, e As MouseEventArgs) Handles lblCustom8.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If Trim(LCase(lblCustom8.Text)) = "" Or Trim(LCase(lblCustom8.Text)) = "web8" Then Exit Sub

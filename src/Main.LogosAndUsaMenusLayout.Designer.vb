@@ -7,9 +7,9 @@ Partial Class Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main))
-        Me.PicCreditAgticoleFR.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.PicCreditAgticoleFR, "Credit Agricole")
-        Me.PicCreditAgticoleFR.Visible = False
+        Me.PicCreditAgricoleFR.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PicCreditAgricoleFR, "Credit Agricole")
+        Me.PicCreditAgricoleFR.Visible = False
         '
         'PicSfrFR
         '

@@ -950,15 +950,15 @@ Partial Class Main
         Me.ToolTip1.SetToolTip(Me.PicAmazonIT, "Amazon (Italy)")
         Me.PicAmazonIT.Visible = False
         '
-        'PicCreditAgticoleFR
+        'PicCreditAgricoleFR
         '
-        Me.PicCreditAgticoleFR.BackColor = System.Drawing.Color.LightGray
-        Me.PicCreditAgticoleFR.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PicCreditAgticoleFR.Image = Global.GoWorld.My.Resources.Resources.creditagricole32
-        Me.PicCreditAgticoleFR.Location = New System.Drawing.Point(389, 670)
-        Me.PicCreditAgticoleFR.Margin = New System.Windows.Forms.Padding(0)
-        Me.PicCreditAgticoleFR.Name = "PicCreditAgticoleFR"
-        Me.PicCreditAgticoleFR.Size = New System.Drawing.Size(32, 32)
-        Me.PicCreditAgticoleFR.TabIndex = 424
+        Me.PicCreditAgricoleFR.BackColor = System.Drawing.Color.LightGray
+        Me.PicCreditAgricoleFR.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PicCreditAgricoleFR.Image = Global.GoWorld.My.Resources.Resources.creditagricole32
+        Me.PicCreditAgricoleFR.Location = New System.Drawing.Point(389, 670)
+        Me.PicCreditAgricoleFR.Margin = New System.Windows.Forms.Padding(0)
+        Me.PicCreditAgricoleFR.Name = "PicCreditAgricoleFR"
+        Me.PicCreditAgricoleFR.Size = New System.Drawing.Size(32, 32)
+        Me.PicCreditAgricoleFR.TabIndex = 424
     End Sub
 End Class

@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' On button release, left opens the store now. Right makes it the icon's store and saves that
     ''' choice.
     ''' </summary>
-    Private Sub WalmartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WalmartToolStripMenuItem.MouseUp
+    Private Sub WalmartToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WalmartToolStripMenuItem.MouseUp
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left 'launch selected service 
 
@@ -24,7 +24,7 @@ Partial Public Class Main
         End Select
     End Sub
 
-    Private Sub HomeDepotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HomeDepotToolStripMenuItem.MouseUp
+    Private Sub HomeDepotToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HomeDepotToolStripMenuItem.MouseUp
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left 'launch selected service 
 
@@ -39,7 +39,7 @@ Partial Public Class Main
         End Select
     End Sub
 
-    Private Sub IkeaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles IkeaToolStripMenuItem.MouseUp
+    Private Sub IkeaToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles IkeaToolStripMenuItem.MouseUp
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left 'launch selected service 
 
@@ -63,7 +63,7 @@ Partial Public Class Main
         speak("the stores category is now empty.")
     End Sub
 
-    Private Sub lblGreenBar_Click(sender As System.Object, e As System.EventArgs) Handles lblBlueBar.Click
+    Private Sub lblBlueBar_Click(sender As System.Object, e As System.EventArgs) Handles lblBlueBar.Click
         selectStripColor()
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class Main
         End Select
     End Sub
 
-    Private Sub PicMailBox_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicMailBox.MouseUp
+    Private Sub PicMailBox_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicMailBox.MouseUp
         On Error Resume Next
         ' Only a left-button release launches mail. Errors from the launch are ignored.
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
@@ -236,15 +236,15 @@ Partial Public Class Main
         MyMailChoice = "yahoo"
     End Sub
 
-    Private Sub CitiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CitiToolStripMenuItem.MouseUp
+    Private Sub CitiToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CitiToolStripMenuItem.MouseUp
 
     End Sub
 
-    Private Sub FoxNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoxNewsToolStripMenuItem.MouseUp
+    Private Sub FoxNewsToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoxNewsToolStripMenuItem.MouseUp
 
     End Sub
 
-    Private Sub PicNewsUSA_Click(sender As System.Object, e As System.EventArgs) Handles PicNewsUSA.MouseUp
+    Private Sub PicNewsUSA_MouseUp(sender As System.Object, e As System.EventArgs) Handles PicNewsUSA.MouseUp
 
     End Sub
 

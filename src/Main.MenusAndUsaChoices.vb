@@ -48,7 +48,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub PicOpen1ES_MouseEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicOpen1ES.MouseUp
+  Private Sub PicOpen1ES_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicOpen1ES.MouseUp
     On Error Resume Next
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
@@ -131,7 +131,7 @@ Partial Public Class Main
     ContextSpeech.Show()
   End Sub
 
-  Private Sub ToolStripGOchina_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGOchina.Click
+  Private Sub ToolStripGOchina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGOchina.Click
     GOchina()
   End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class Main
     GOrussia()
   End Sub
 
-  Private Sub ToolStripAustralia_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAustralia.Click
+  Private Sub ToolStripAustralia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAustralia.Click
     GoAustralia()
   End Sub
 
@@ -159,7 +159,7 @@ Partial Public Class Main
     GOgermany()
   End Sub
 
-  Private Sub ToolStripGoGreatBritain_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGoGreatBritain.Click
+  Private Sub ToolStripGoGreatBritain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGoGreatBritain.Click
     GoGreatBritain()
   End Sub
 
@@ -183,7 +183,7 @@ Partial Public Class Main
     GOMexico()
   End Sub
 
-  Private Sub ToolStripGOusa_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGOusa.Click
+  Private Sub ToolStripGOusa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGOusa.Click
     GOusa()
   End Sub
 
@@ -598,7 +598,7 @@ Partial Public Class Main
     ShowMyNotes()
   End Sub
 
-  Private Sub PicOpen1USA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicZillow.Click
+  Private Sub PicZillow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicZillow.Click
     Zillow()
   End Sub
 
@@ -674,7 +674,7 @@ Partial Public Class Main
   ''' This is hooked to MouseUp rather than Click so the two buttons can differ. Left opens the
   ''' bank once. Right makes it the site the bank icon launches from then on.
   ''' </summary>
-  Private Sub BankOfAmericaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BankOfAmericaToolStripMenuItem.MouseUp
+  Private Sub BankOfAmericaToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BankOfAmericaToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         boa()
@@ -691,7 +691,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub ChaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChaseToolStripMenuItem.MouseUp
+  Private Sub ChaseToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChaseToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         chase()
@@ -704,7 +704,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub CitiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CitiToolStripMenuItem.MouseUp
+  Private Sub CitiToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CitiToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Me.Citigroup()
@@ -717,7 +717,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub ForbesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForbesToolStripMenuItem.MouseUp
+  Private Sub ForbesToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForbesToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Forbes()
@@ -730,7 +730,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub WellsFargoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WellsFargoToolStripMenuItem.MouseUp
+  Private Sub WellsFargoToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WellsFargoToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Wellsfargo()
@@ -759,7 +759,7 @@ Partial Public Class Main
   ''' Works the same way as the bank icon. The Tag must match a key written to NewsUSA.txt by the
   ''' menu handlers below. "nonews" or any other value only speaks the hint.
   ''' </summary>
-  Private Sub PicNewsUSA_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicNewsUSA.MouseUp
+  Private Sub PicNewsUSA_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicNewsUSA.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Select Case PicNewsUSA.Tag
@@ -777,9 +777,9 @@ Partial Public Class Main
 
   ''' <summary>
   ''' Left opens CNN once. Right stores "cnn" as both Tag and saved value, which must match the
-  ''' Case label in PicNewsUSA_Click.
+  ''' Case label in PicNewsUSA_MouseUp.
   ''' </summary>
-  Private Sub CNNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CNNToolStripMenuItem.MouseUp
+  Private Sub CNNToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CNNToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         CNN()
@@ -792,7 +792,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub FoxNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FoxNewsToolStripMenuItem.MouseUp
+  Private Sub FoxNewsToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FoxNewsToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Foxnews()
@@ -805,7 +805,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub HuffingtonPostToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HuffingtonPostToolStripMenuItem.MouseUp
+  Private Sub HuffingtonPostToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HuffingtonPostToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         HuffingtonPost()
@@ -818,7 +818,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub TheGuardianToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TheGuardianToolStripMenuItem.MouseUp
+  Private Sub TheGuardianToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TheGuardianToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Me.TheGuardian()
@@ -831,7 +831,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub nytimesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NYtimesToolStripMenuItem.MouseUp
+  Private Sub NYtimesToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NYtimesToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         nyTimes()
@@ -859,7 +859,7 @@ Partial Public Class Main
   ''' Works the same way as the bank and news icons. The Tag must match a key written to
   ''' StoresUSA.txt, and anything else only speaks the hint.
   ''' </summary>
-  Private Sub PicStoresUSA_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicStoresUSA.MouseUp
+  Private Sub PicStoresUSA_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicStoresUSA.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Select Case PicStoresUSA.Tag
@@ -877,9 +877,9 @@ Partial Public Class Main
 
   ''' <summary>
   ''' Left opens Best Buy once. Right stores "bestbuy" as both Tag and saved value, which must
-  ''' match the Case label in PicStoresUSA_Click.
+  ''' match the Case label in PicStoresUSA_MouseUp.
   ''' </summary>
-  Private Sub bestbuyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BestBuyToolStripMenuItem.MouseUp
+  Private Sub BestBuyToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BestBuyToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         bestbuy()
@@ -892,7 +892,7 @@ Partial Public Class Main
     End Select
   End Sub
 
-  Private Sub TargetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TargetToolStripMenuItem.MouseUp
+  Private Sub TargetToolStripMenuItem_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TargetToolStripMenuItem.MouseUp
     Select Case e.Button
       Case Windows.Forms.MouseButtons.Left
         Target()

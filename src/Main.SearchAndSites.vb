@@ -236,11 +236,11 @@ Partial Public Class Main
         yahoo()
     End Sub
 
-    Private Sub MenuCustom1Name_MouseHover(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom1Name.MouseUp
+    Private Sub MenuCustom1Name_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom1Name.MouseUp
 
     End Sub
 
-    Private Sub MenuCustom1URL_MouseHover(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom1URL.MouseUp
+    Private Sub MenuCustom1URL_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom1URL.MouseUp
 
     End Sub
 
@@ -721,7 +721,7 @@ Partial Public Class Main
         playNoSound()
     End Sub
 
-    Private Sub picMyPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMyPC.MouseUp
+    Private Sub picMyPC_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMyPC.MouseUp
 
     End Sub
 
@@ -852,7 +852,7 @@ Partial Public Class Main
         HideMe()
     End Sub
 
-    Private Sub ToolStripGoWorld_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGoWorld.Click
+    Private Sub ToolStripGoWorld_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripGoWorld.Click
         GOworld()
 
     End Sub
@@ -870,7 +870,7 @@ Partial Public Class Main
     ''' left release speaks. The Right case is empty, and any other button falls through with no
     ''' action.
     ''' </summary>
-    Private Sub PicOpen1China_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicOpen1CH.MouseUp
+    Private Sub PicOpen1CH_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicOpen1CH.MouseUp
         On Error Resume Next
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left

@@ -92,7 +92,7 @@ Partial Public Class Main
         lblMyPC.Visible = False
     End Sub
 
-    Private Sub picMyPC_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles picMyPC.MouseUp
+    Private Sub picMyPC_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles picMyPC.MouseUp
         ' Errors from the launch are ignored, so HideMe still runs.
         On Error Resume Next
         ' Only the left button opens the folder.
@@ -108,11 +108,11 @@ Partial Public Class Main
         Notes.Focus()
     End Sub
 
-    Private Sub btnHide2MouseEnter(sender As Object, e As System.EventArgs) Handles btnHide2.MouseEnter
+    Private Sub btnHide2_MouseEnter(sender As Object, e As System.EventArgs) Handles btnHide2.MouseEnter
         btnHide2.ForeColor = Color.White
     End Sub
 
-    Private Sub btnHide2MouseLeave(sender As Object, e As System.EventArgs) Handles btnHide2.MouseLeave
+    Private Sub btnHide2_MouseLeave(sender As Object, e As System.EventArgs) Handles btnHide2.MouseLeave
         btnHide2.ForeColor = Color.Gray
     End Sub
 
@@ -120,11 +120,11 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub btnDesktopMouseEnter(sender As Object, e As System.EventArgs) Handles btnDesktop.MouseEnter
+    Private Sub btnDesktop_MouseEnter(sender As Object, e As System.EventArgs) Handles btnDesktop.MouseEnter
         btnDesktop.ForeColor = Color.White
     End Sub
 
-    Private Sub btnDesktopMouseLeave(sender As Object, e As System.EventArgs) Handles btnDesktop.MouseLeave
+    Private Sub btnDesktop_MouseLeave(sender As Object, e As System.EventArgs) Handles btnDesktop.MouseLeave
         btnDesktop.ForeColor = Color.Gray
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public Class Main
         Application.DoEvents()
     End Sub
 
-    Private Sub PicMic_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PicMic.MouseUp
+    Private Sub PicMic_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PicMic.MouseUp
         On Error Resume Next
         QuietBoth()
         ' The first click only speaks a hint and arms cnt82; recognition starts from the second

@@ -68,7 +68,7 @@ Partial Public Class Main
 
 #Region "Exit program"
 
-    Private Sub ToolStripMenuItem2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripExit.Click
+    Private Sub ToolStripExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripExit.Click
         exitProgram()
     End Sub
     Sub exitProgram()

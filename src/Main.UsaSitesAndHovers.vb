@@ -12,7 +12,7 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Used as the limit of 91 on the custom URL hint counter cnt91.
+    ''' The left Windows key's virtual-key code, for keybd_event.
     ''' </summary>
     Const VK_LWIN As Integer = 91
     Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer)
@@ -28,7 +28,7 @@ Partial Public Class Main
         Me.lblCustom8.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom9_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCustom9.MouseUp
+    Private Sub lblCustom9_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCustom9.MouseUp
         ' Errors from Process.Start are ignored, so the name is still spoken and HideMe still runs
         ' when the launch fails.
         On Error Resume Next
@@ -54,7 +54,7 @@ Partial Public Class Main
         Me.lblCustom9.ForeColor = leaveColor
     End Sub
 
-    Private Sub lblCustom10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCustom10.MouseUp
+    Private Sub lblCustom10_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCustom10.MouseUp
         On Error Resume Next
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         ' Same rule as slot 9: an empty label or "web10" means the slot is unset.
@@ -127,7 +127,7 @@ Partial Public Class Main
     ''' <summary>
     ''' This handler opens and announces Linio.
     ''' </summary>
-    Private Sub PicMileroticosMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicLinioMX.Click
+    Private Sub PicLinioMX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicLinioMX.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("www.Linio.com.mx")
         speak("Linio")
@@ -411,7 +411,7 @@ Partial Public Class Main
     ''' Runs on Click of ToolStripGoWorlds. It speaks the voice-command help and then shows
     ''' ContextSpeech.
     ''' </summary>
-    Private Sub ToolStripGoWorlds_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripGoWorlds.Click
+    Private Sub ToolStripGoWorlds_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripGoWorlds.Click
         ' The spoken country count and examples must match the voice grammar and the country menu
         ' items.
         speak("after clicking on the microphone icon, speak the word go and the name of any of the 17 countries. for example, say, go, china, or say, go, india. you can also say, go, world.")
@@ -543,18 +543,16 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Runs on MouseUp despite its name. cnt91 counts up from Nothing (read as 0), so the hint is
-    ''' spoken on each of the first 91 mouse-ups and then stops.
+    ''' cnt91 counts up from 89, so the hint is spoken on the first two mouse-ups and then stops.
     ''' </summary>
-    Private Sub MenuCustom1URL_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCustom1URL.MouseUp
-        If cnt91 <> VK_LWIN Then cnt91 = cnt91 + 1 : speak("just enter a simple URL, for example, trucks dot com")
+    Private Sub MenuCustom1URL_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCustom1URL.MouseUp
+        If cnt91 <> 91 Then cnt91 = cnt91 + 1 : speak("just enter a simple URL, for example, trucks dot com")
     End Sub
 
     ''' <summary>
-    ''' Runs on MouseUp despite its name. The hint is spoken on each of the first 83 mouse-ups,
-    ''' until cnt83 reaches 83.
+    ''' cnt83 counts up from 81, so the hint is spoken on the first two mouse-ups and then stops.
     ''' </summary>
-    Private Sub MenuCustom1Name_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCustom1Name.MouseUp
+    Private Sub MenuCustom1Name_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCustom1Name.MouseUp
         If cnt83 <> 83 Then cnt83 = cnt83 + 1 : speak("enter a short name for this URL, for example, trucks")
     End Sub
 
@@ -661,14 +659,14 @@ Partial Public Class Main
     ''' <summary>
     ''' Handles MouseUp for any mouse button, not only a left click.
     ''' </summary>
-    Private Sub lblCountry_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCountry.MouseUp
+    Private Sub lblCountry_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCountry.MouseUp
         WorldKnowledge()
     End Sub
 
     ''' <summary>
     ''' Wired to lblQuietSpeaking, not to a label named lblStop.
     ''' </summary>
-    Private Sub lblStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblQuietSpeaking.Click
+    Private Sub lblQuietSpeaking_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblQuietSpeaking.Click
         StopSpeaking()
     End Sub
 

@@ -204,7 +204,7 @@ Public Class Notes
         MsgBox(helpmsg, 0, "My Notes Help")
     End Sub
 
-    Private Sub picTools_Click(sender As Object, e As EventArgs) Handles picDrive.Click
+    Private Sub picDrive_Click(sender As Object, e As EventArgs) Handles picDrive.Click
         If cnt93 <> 93 Then
             cnt93 = 93
             Main.speak("backup and restore your my notes, personal data")

@@ -35,7 +35,7 @@ Public Class Videos
         Call Main.playNoSound()
     End Sub
 
-    Private Sub btnVideoNavigation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavigation.Click
+    Private Sub btnNavigation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavigation.Click
         ' With On Error Resume Next, a failing step is skipped and the remaining steps still run.
         On Error Resume Next
 
@@ -134,7 +134,7 @@ Public Class Videos
     ''' <summary>
     ''' The main window is shown again only after this window has closed.
     ''' </summary>
-    Private Sub btnHide2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Call meClose()
         Call Main.ShowMe()
     End Sub
