@@ -152,19 +152,19 @@ Partial Public Class Main
     ''' On a missing or unreadable file the error is skipped and MyText keeps whatever value it came
     ''' in with.
     ''' </summary>
-    Public Sub ReadMe(ByVal xxx, ByRef MyText)
+    Public Sub ReadMe(ByVal fileName, ByRef MyText)
         On Error Resume Next
 
 
-        MyText = My.Computer.FileSystem.ReadAllText(ApplicationData & "\GoWorldData\" & xxx)
+        MyText = My.Computer.FileSystem.ReadAllText(ApplicationData & "\GoWorldData\" & fileName)
 
     End Sub
 
-    Public Sub WriteMe(ByVal xxx, ByVal MyText)
+    Public Sub WriteMe(ByVal fileName, ByVal MyText)
         On Error Resume Next
         ' False overwrites the whole note rather than appending. Write errors are ignored
         ' silently.
-        My.Computer.FileSystem.WriteAllText(ApplicationData & "\GoWorldData\" & xxx, MyText, False)
+        My.Computer.FileSystem.WriteAllText(ApplicationData & "\GoWorldData\" & fileName, MyText, False)
 
     End Sub
 
@@ -173,14 +173,14 @@ Partial Public Class Main
         TextBox.Select(0, 0)
     End Sub
 
-    Public Sub speak(ByVal xxx)
+    Public Sub speak(ByVal text)
         On Error Resume Next
 
         ' Pending speech is cancelled first, so new text replaces what is being spoken instead of
         ' queuing behind it.
         synth.SpeakAsyncCancelAll()
 
-        synth.SpeakAsync(LCase(xxx))
+        synth.SpeakAsync(LCase(text))
 
     End Sub
 
@@ -229,12 +229,12 @@ Partial Public Class Main
     End Sub
 
     Public Sub DownloaderInfo()
-        Dim xxx = "The 4 video downloaders are all FREE. You can get the video downloader of your choice by clicking on one of the Gets... Download and install as instructed. The video downloader installations may promote upgrades and/or installation of additional software that you may not want. Decline unwanted additional software as appropriate. If given the choice, choose custom installation and uncheck additional offers that you do not want. These video downloaders are very popular. Just be careful with the downloader installation setup."
+        Dim msg = "The 4 video downloaders are all FREE. You can get the video downloader of your choice by clicking on one of the Gets... Download and install as instructed. The video downloader installations may promote upgrades and/or installation of additional software that you may not want. Decline unwanted additional software as appropriate. If given the choice, choose custom installation and uncheck additional offers that you do not want. These video downloaders are very popular. Just be careful with the downloader installation setup."
 
 
         ' Speech is asynchronous, so reading continues while the modal message box is open.
-        speak(xxx)
-        MsgBox(xxx, MsgBoxStyle.Information, "Downloader Information")
+        speak(msg)
+        MsgBox(msg, MsgBoxStyle.Information, "Downloader Information")
     End Sub
 
     Private Sub MenuUmmyVideoDownloader_Click(sender As Object, e As System.EventArgs) Handles MenuUmmyVideoDownloader.Click
@@ -289,7 +289,7 @@ Partial Public Class Main
     ''' </summary>
     Public Sub FreeYouTubeDownloader()
 
-        Dim xxx = "The Free YouTube Downloader program, is not installed on this computer."
+        Dim msg = "The Free YouTube Downloader program, is not installed on this computer."
         Try
             System.Diagnostics.Process.Start(HomeDrive & "\Program Files\Free YouTube Downloader\YouTubeDownloader.exe")
             speak("Free YouTube, Downloader. loading. please wait.")
@@ -309,7 +309,7 @@ Partial Public Class Main
         Catch ex As Exception
             ' Reached only when neither path starts. The pause lets the spoken message begin
             ' before the menu for getting a downloader opens.
-            speak(xxx)
+            speak(msg)
             Sleep(500)
             ContextYTD.Show()
             ContextYTD.Show(Me.Left + picYTDownloader.Left + (picYTDownloader.Width * 0.25), Me.Top + picYTDownloader.Top + (picYTDownloader.Height * 0.75))

@@ -599,8 +599,7 @@ Partial Public Class Main
             Call speak("google mail")
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom1URL.Text)
-            xxx = MenuCustom1URL.Text.ToString.Replace("www.", "")
-            Call speak(xxx)
+            Call speak(MenuCustom1URL.Text.Replace("www.", ""))
         End If
         Call HideMe()
 
@@ -632,8 +631,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom2URL.Text)
         End If
-        xxx = MenuCustom2URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom2URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 
@@ -658,8 +656,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom3URL.Text)
         End If
-        xxx = MenuCustom3URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom3URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 
@@ -682,8 +679,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom4URL.Text)
         End If
-        xxx = MenuCustom4URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom4URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 
@@ -704,8 +700,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom5URL.Text)
         End If
-        xxx = MenuCustom5URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom5URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 
@@ -726,8 +721,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom6URL.Text)
         End If
-        xxx = MenuCustom6URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom6URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 
@@ -748,8 +742,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom7URL.Text)
         End If
-        xxx = MenuCustom7URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom7URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 
@@ -770,8 +763,7 @@ Partial Public Class Main
         Else
             System.Diagnostics.Process.Start("www." & MenuCustom8URL.Text)
         End If
-        xxx = MenuCustom8URL.Text.ToString.Replace("www.", "")
-        Call speak(xxx)
+        Call speak(MenuCustom8URL.Text.Replace("www.", ""))
         Call HideMe()
     End Sub
 

@@ -28,12 +28,12 @@ Partial Public Class Main
         TextBox.SelectionStart = 0
 
         ' Check directory does not exist. 
-        If System.IO.Directory.Exists(CStr(ApplicationData & "\GoWorldData\")) = False Then
+        If System.IO.Directory.Exists(ApplicationData & "\GoWorldData\") = False Then
             ' if it does not exist, create the directory. 
-            System.IO.Directory.CreateDirectory(CStr(ApplicationData & "\GoWorldData\"))
+            System.IO.Directory.CreateDirectory(ApplicationData & "\GoWorldData\")
         End If
 
-        lblVersion.Text = CStr(Version)
+        lblVersion.Text = Version
         Dim ToolTip1 As ToolTip
         ToolTip1 = New ToolTip(Me.components)
 
@@ -42,7 +42,7 @@ Partial Public Class Main
         swFirstTime = "y"
 
         ' Check if file exists with its full path
-        If File.Exists(CStr(ApplicationData & "\GoWorldData\FirstTime.txt")) Then
+        If File.Exists(ApplicationData & "\GoWorldData\FirstTime.txt") Then
         Else
             ' On a first run, everything below is skipped, including the settings load, ShowMe and
             ' RotateEarth.
@@ -64,7 +64,7 @@ Partial Public Class Main
             playFanfare()
             speak("Welcome to the go world program.")
 
-            TextBox.Text = CStr(Welcome)
+            TextBox.Text = Welcome
 
             Call Sleep(10)
             System.Windows.Forms.Application.DoEvents()

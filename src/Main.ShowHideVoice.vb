@@ -187,10 +187,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Blocks the UI thread for xxx milliseconds; nothing repaints in that time.
+    ''' Blocks the UI thread for the given milliseconds; nothing repaints in that time.
     ''' </summary>
-    Public Sub Sleep(ByRef xxx)
-        System.Threading.Thread.Sleep(xxx)
+    Public Sub Sleep(ByRef milliseconds)
+        System.Threading.Thread.Sleep(milliseconds)
     End Sub
 
 

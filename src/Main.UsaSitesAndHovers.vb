@@ -41,8 +41,7 @@ Partial Public Class Main
             System.Diagnostics.Process.Start("https://mail.google.com")
         Else : System.Diagnostics.Process.Start("www." & MenuCustom9URL.Text)
         End If
-        xxx = MenuCustom9URL.Text.ToString.Replace("www.", "")
-        speak(xxx)
+        speak(MenuCustom9URL.Text.Replace("www.", ""))
         HideMe()
     End Sub
 
@@ -63,8 +62,7 @@ Partial Public Class Main
             System.Diagnostics.Process.Start("https://mail.google.com")
         Else : System.Diagnostics.Process.Start("www." & MenuCustom10URL.Text)
         End If
-        xxx = MenuCustom10URL.Text.ToString.Replace("www.", "")
-        speak(xxx)
+        speak(MenuCustom10URL.Text.Replace("www.", ""))
         HideMe()
     End Sub
 

@@ -197,7 +197,6 @@ Partial Public Class Main
     Dim cnt79 = 0
 
 #Region "monitor voice commands"
-    Dim xxx = ""
 
 #End Region
 #End Region

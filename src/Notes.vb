@@ -108,69 +108,69 @@ Public Class Notes
     End Sub
 
     ''' <summary>
-    ''' Sets swURL to 1 when xxx, the lower-case form of MySelectedText, holds no "@" or space and
+    ''' Sets swURL to 1 when address, the lower-case form of MySelectedText, holds no "@" or space and
     ''' contains a listed suffix anywhere. MySelectedText then gets "www." unless it has a prefix.
     ''' </summary>
-    Private Sub CheckURL(ByVal xxx)
+    Private Sub CheckURL(ByVal address)
         On Error Resume Next
         swURL = 0
-        If xxx.Contains("@") Then Exit Sub
-        If xxx.Contains(" ") Then Exit Sub
+        If address.Contains("@") Then Exit Sub
+        If address.Contains(" ") Then Exit Sub
 
         ' The first match wins. ".co" also matches any text that contains ".com" or ".co".
-        If xxx.contains(".com") Then
+        If address.contains(".com") Then
             swURL = 1
-        ElseIf xxx.contains(".org") Then
+        ElseIf address.contains(".org") Then
             swURL = 1
-        ElseIf xxx.contains(".net") Then
+        ElseIf address.contains(".net") Then
             swURL = 1
-        ElseIf xxx.contains(".edu") Then
+        ElseIf address.contains(".edu") Then
             swURL = 1
-        ElseIf xxx.contains(".gov") Then
+        ElseIf address.contains(".gov") Then
             swURL = 1
-        ElseIf xxx.contains(".us") Then
+        ElseIf address.contains(".us") Then
             swURL = 1
-        ElseIf xxx.contains(".int") Then
+        ElseIf address.contains(".int") Then
             swURL = 1
-        ElseIf xxx.contains(".mil") Then
+        ElseIf address.contains(".mil") Then
             swURL = 1
-        ElseIf xxx.contains(".info") Then
+        ElseIf address.contains(".info") Then
             swURL = 1
-        ElseIf xxx.contains(".biz") Then
+        ElseIf address.contains(".biz") Then
             swURL = 1
-        ElseIf xxx.contains(".fr") Then
+        ElseIf address.contains(".fr") Then
             swURL = 1
-        ElseIf xxx.contains(".br") Then
+        ElseIf address.contains(".br") Then
             swURL = 1
-        ElseIf xxx.contains(".mx") Then
+        ElseIf address.contains(".mx") Then
             swURL = 1
-        ElseIf xxx.contains(".de") Then
+        ElseIf address.contains(".de") Then
             swURL = 1
-        ElseIf xxx.contains(".hk") Then
+        ElseIf address.contains(".hk") Then
             swURL = 1
-        ElseIf xxx.contains(".jp") Then
+        ElseIf address.contains(".jp") Then
             swURL = 1
-        ElseIf xxx.contains(".it") Then
+        ElseIf address.contains(".it") Then
             swURL = 1
-        ElseIf xxx.contains(".ru") Then
+        ElseIf address.contains(".ru") Then
             swURL = 1
-        ElseIf xxx.contains(".tk") Then
+        ElseIf address.contains(".tk") Then
             swURL = 1
-        ElseIf xxx.contains(".co") Then
+        ElseIf address.contains(".co") Then
             swURL = 1
-        ElseIf xxx.contains(".me") Then
+        ElseIf address.contains(".me") Then
             swURL = 1
-        ElseIf xxx.contains(".mobi") Then
+        ElseIf address.contains(".mobi") Then
             swURL = 1
-        ElseIf xxx.contains(".tv") Then
+        ElseIf address.contains(".tv") Then
             swURL = 1
         Else
             Exit Sub
         End If
 
-        If xxx.StartsWith("www.") Then Exit Sub
-        If xxx.StartsWith("http://") Then Exit Sub
-        If xxx.StartsWith("https://") Then Exit Sub
+        If address.StartsWith("www.") Then Exit Sub
+        If address.StartsWith("http://") Then Exit Sub
+        If address.StartsWith("https://") Then Exit Sub
         MySelectedText = "www." & MySelectedText
     End Sub
 
