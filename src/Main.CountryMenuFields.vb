@@ -15,15 +15,15 @@ Partial Public Class Main
     Friend WithEvents contextForBestResults As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents contextBeep As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator49 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextSouthAmerica As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextNorthAmerica As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextEurope As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextAustraliaContinent As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextAsia As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripGOchina As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripIndia As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripGOjapan As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextAntarticaContinent As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextAntarcticaContinent As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents contextAfrica As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripGOrussia As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripAustralia As System.Windows.Forms.ToolStripMenuItem
@@ -38,7 +38,7 @@ Partial Public Class Main
     Friend WithEvents ToolStripGOusa As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripBrazil As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents contextNigeria As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextAntartica As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextAntarctica As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
     ''' Friend makes these picture boxes reachable from anywhere in the assembly, not just this
     ''' form, so a rename or removal can break callers outside Main.

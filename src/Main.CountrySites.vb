@@ -915,8 +915,8 @@ Partial Public Class Main
 
     ' ==================     all countries No procedure      ========================
     Private Sub AllNo()
-        ' Every GO routine calls AllNo, so Timer2 is enabled again on every country change.
-        Timer2.Enabled = True
+        ' Every GO routine calls AllNo, so ClearTextTimer is enabled again on every country change.
+        ClearTextTimer.Enabled = True
         ' Each No routine only sets Visible to False and leaves Top alone. The matching Yes
         ' routine sets Top again before each logo is shown. A country added to the program needs
         ' its No routine added to this list, or its logos stay visible when another country is

@@ -14,21 +14,17 @@ Partial Public Class Main
     Friend WithEvents ContextSpeech As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripGoWorlds As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator42 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClickEachEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblQuietSpeaking As System.Windows.Forms.Label
     ''' <summary>
     ''' Each shortcut has its own strip with one layout: a menu item, the URL box, a separator, the
     ''' name and notes boxes, a separator, Save, a separator, then Remove.
     ''' </summary>
-    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    ''' <summary>
-    ''' The top item's name is not uniform across strips (CustomWeb1, ToolStripMenuItem74,
-    ''' CustomWeb3), so it cannot be derived from the shortcut number.
-    ''' </summary>
+    Friend WithEvents ContextCustomWeb1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CustomWeb1 As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
     ''' The text boxes and commands follow MenuCustom{N}URL, Name, Notes, Save and Remove, where N
-    ''' matches the ContextMenuStrip number. Keep that pairing when adding or renaming.
+    ''' matches the ContextCustomWeb number. Keep that pairing when adding or renaming.
     ''' </summary>
     Friend WithEvents MenuCustom1URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
@@ -38,8 +34,8 @@ Partial Public Class Main
     Friend WithEvents MenuCustom1Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom1Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom2URL As System.Windows.Forms.ToolStripTextBox
     ''' <summary>
     ''' Separator numbers are not in sequence with the strips, so they cannot be derived from the
@@ -52,7 +48,7 @@ Partial Public Class Main
     Friend WithEvents MenuCustom2Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom2Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextCustomWeb3 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CustomWeb3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom3URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
@@ -62,8 +58,8 @@ Partial Public Class Main
     Friend WithEvents MenuCustom3Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom3Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip4 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem78 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb4 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom4URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom4Name As System.Windows.Forms.ToolStripTextBox
@@ -72,8 +68,8 @@ Partial Public Class Main
     Friend WithEvents MenuCustom4Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom4Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip5 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb5 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom5URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
 #End Region

@@ -39,7 +39,7 @@ Partial Class Main
         '
         'lblCustom4
         '
-        Me.lblCustom4.ContextMenuStrip = Me.ContextMenuStrip4
+        Me.lblCustom4.ContextMenuStrip = Me.ContextCustomWeb4
         Me.lblCustom4.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -50,26 +50,26 @@ Partial Class Main
         Me.lblCustom4.Text = "Web4"
         Me.lblCustom4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip4
+        'ContextCustomWeb4
         '
-        Me.ContextMenuStrip4.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip4.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem78})
-        Me.ContextMenuStrip4.Name = "ContextMyPc"
-        Me.ContextMenuStrip4.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb4.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb4.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb4})
+        Me.ContextCustomWeb4.Name = "ContextMyPc"
+        Me.ContextCustomWeb4.Size = New System.Drawing.Size(242, 42)
         '
-        'ToolStripMenuItem78
+        'CustomWeb4
         '
-        Me.ToolStripMenuItem78.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem78.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom4URL, Me.ToolStripSeparator14, Me.MenuCustom4Name, Me.MenuCustom4Notes, Me.ToolStripSeparator15, Me.MenuCustom4Save, Me.ToolStripSeparator16, Me.MenuCustom4Remove})
-        Me.ToolStripMenuItem78.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem78.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem78.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem78.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem78.Name = "ToolStripMenuItem78"
-        Me.ToolStripMenuItem78.Size = New System.Drawing.Size(241, 38)
-        Me.ToolStripMenuItem78.Text = "Custom Web 4"
+        Me.CustomWeb4.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom4URL, Me.ToolStripSeparator14, Me.MenuCustom4Name, Me.MenuCustom4Notes, Me.ToolStripSeparator15, Me.MenuCustom4Save, Me.ToolStripSeparator16, Me.MenuCustom4Remove})
+        Me.CustomWeb4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb4.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb4.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb4.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb4.Name = "CustomWeb4"
+        Me.CustomWeb4.Size = New System.Drawing.Size(241, 38)
+        Me.CustomWeb4.Text = "Custom Web 4"
         '
         'MenuCustom4URL
         '
@@ -136,7 +136,7 @@ Partial Class Main
         '
         'lblCustom5
         '
-        Me.lblCustom5.ContextMenuStrip = Me.ContextMenuStrip5
+        Me.lblCustom5.ContextMenuStrip = Me.ContextCustomWeb5
         Me.lblCustom5.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -147,26 +147,26 @@ Partial Class Main
         Me.lblCustom5.Text = "Web5"
         Me.lblCustom5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip5
+        'ContextCustomWeb5
         '
-        Me.ContextMenuStrip5.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip5.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip5.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip5.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem81})
-        Me.ContextMenuStrip5.Name = "ContextMyPc"
-        Me.ContextMenuStrip5.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb5.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb5.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb5.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb5.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb5})
+        Me.ContextCustomWeb5.Name = "ContextMyPc"
+        Me.ContextCustomWeb5.Size = New System.Drawing.Size(242, 42)
         '
-        'ToolStripMenuItem81
+        'CustomWeb5
         '
-        Me.ToolStripMenuItem81.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem81.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom5URL, Me.ToolStripSeparator17, Me.MenuCustom5Name, Me.MenuCustom5Notes, Me.ToolStripSeparator18, Me.MenuCustom5Save, Me.ToolStripSeparator19, Me.MenuCustom5Remove})
-        Me.ToolStripMenuItem81.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem81.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem81.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem81.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem81.Name = "ToolStripMenuItem81"
-        Me.ToolStripMenuItem81.Size = New System.Drawing.Size(241, 38)
-        Me.ToolStripMenuItem81.Text = "Custom Web 5"
+        Me.CustomWeb5.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom5URL, Me.ToolStripSeparator17, Me.MenuCustom5Name, Me.MenuCustom5Notes, Me.ToolStripSeparator18, Me.MenuCustom5Save, Me.ToolStripSeparator19, Me.MenuCustom5Remove})
+        Me.CustomWeb5.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb5.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb5.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb5.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb5.Name = "CustomWeb5"
+        Me.CustomWeb5.Size = New System.Drawing.Size(241, 38)
+        Me.CustomWeb5.Text = "Custom Web 5"
         '
         'MenuCustom5URL
         '
@@ -233,7 +233,7 @@ Partial Class Main
         '
         'lblCustom10
         '
-        Me.lblCustom10.ContextMenuStrip = Me.ContextMenuStrip10
+        Me.lblCustom10.ContextMenuStrip = Me.ContextCustomWeb10
         Me.lblCustom10.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom10.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -244,26 +244,26 @@ Partial Class Main
         Me.lblCustom10.Text = "Web10"
         Me.lblCustom10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip10
+        'ContextCustomWeb10
         '
-        Me.ContextMenuStrip10.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip10.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip10.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip10.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem96})
-        Me.ContextMenuStrip10.Name = "ContextMyPc"
-        Me.ContextMenuStrip10.Size = New System.Drawing.Size(254, 42)
+        Me.ContextCustomWeb10.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb10.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb10.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb10.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb10})
+        Me.ContextCustomWeb10.Name = "ContextMyPc"
+        Me.ContextCustomWeb10.Size = New System.Drawing.Size(254, 42)
         '
-        'ToolStripMenuItem96
+        'CustomWeb10
         '
-        Me.ToolStripMenuItem96.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem96.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom10URL, Me.ToolStripSeparator37, Me.MenuCustom10Name, Me.MenuCustom10Notes, Me.ToolStripSeparator38, Me.MenuCustom10Save, Me.ToolStripSeparator39, Me.MenuCustom10Remove})
-        Me.ToolStripMenuItem96.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem96.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem96.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem96.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem96.Name = "ToolStripMenuItem96"
-        Me.ToolStripMenuItem96.Size = New System.Drawing.Size(253, 38)
-        Me.ToolStripMenuItem96.Text = "Custom Web 10"
+        Me.CustomWeb10.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb10.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom10URL, Me.ToolStripSeparator37, Me.MenuCustom10Name, Me.MenuCustom10Notes, Me.ToolStripSeparator38, Me.MenuCustom10Save, Me.ToolStripSeparator39, Me.MenuCustom10Remove})
+        Me.CustomWeb10.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb10.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb10.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb10.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb10.Name = "CustomWeb10"
+        Me.CustomWeb10.Size = New System.Drawing.Size(253, 38)
+        Me.CustomWeb10.Text = "Custom Web 10"
         '
         'MenuCustom10URL
         '
@@ -330,7 +330,7 @@ Partial Class Main
         '
         'lblCustom9
         '
-        Me.lblCustom9.ContextMenuStrip = Me.ContextMenuStrip9
+        Me.lblCustom9.ContextMenuStrip = Me.ContextCustomWeb9
         Me.lblCustom9.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -341,26 +341,26 @@ Partial Class Main
         Me.lblCustom9.Text = "Web9"
         Me.lblCustom9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip9
+        'ContextCustomWeb9
         '
-        Me.ContextMenuStrip9.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip9.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip9.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip9.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem93})
-        Me.ContextMenuStrip9.Name = "ContextMyPc"
-        Me.ContextMenuStrip9.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb9.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb9.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb9.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb9.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb9})
+        Me.ContextCustomWeb9.Name = "ContextMyPc"
+        Me.ContextCustomWeb9.Size = New System.Drawing.Size(242, 42)
         '
-        'ToolStripMenuItem93
+        'CustomWeb9
         '
-        Me.ToolStripMenuItem93.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem93.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom9URL, Me.ToolStripSeparator34, Me.MenuCustom9Name, Me.MenuCustom9Notes, Me.ToolStripSeparator35, Me.MenuCustom9Save, Me.ToolStripSeparator36, Me.MenuCustom9Remove})
-        Me.ToolStripMenuItem93.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem93.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem93.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem93.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem93.Name = "ToolStripMenuItem93"
-        Me.ToolStripMenuItem93.Size = New System.Drawing.Size(241, 38)
-        Me.ToolStripMenuItem93.Text = "Custom Web 9"
+        Me.CustomWeb9.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb9.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom9URL, Me.ToolStripSeparator34, Me.MenuCustom9Name, Me.MenuCustom9Notes, Me.ToolStripSeparator35, Me.MenuCustom9Save, Me.ToolStripSeparator36, Me.MenuCustom9Remove})
+        Me.CustomWeb9.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb9.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb9.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb9.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb9.Name = "CustomWeb9"
+        Me.CustomWeb9.Size = New System.Drawing.Size(241, 38)
+        Me.CustomWeb9.Text = "Custom Web 9"
         '
         'MenuCustom9URL
         '
@@ -427,7 +427,7 @@ Partial Class Main
         '
         'lblCustom8
         '
-        Me.lblCustom8.ContextMenuStrip = Me.ContextMenuStrip8
+        Me.lblCustom8.ContextMenuStrip = Me.ContextCustomWeb8
         Me.lblCustom8.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom8.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -438,26 +438,26 @@ Partial Class Main
         Me.lblCustom8.Text = "Web8"
         Me.lblCustom8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip8
+        'ContextCustomWeb8
         '
-        Me.ContextMenuStrip8.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip8.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip8.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem90})
-        Me.ContextMenuStrip8.Name = "ContextMyPc"
-        Me.ContextMenuStrip8.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb8.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb8.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb8.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb8})
+        Me.ContextCustomWeb8.Name = "ContextMyPc"
+        Me.ContextCustomWeb8.Size = New System.Drawing.Size(242, 42)
         '
-        'ToolStripMenuItem90
+        'CustomWeb8
         '
-        Me.ToolStripMenuItem90.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem90.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom8URL, Me.ToolStripSeparator31, Me.MenuCustom8Name, Me.MenuCustom8Notes, Me.ToolStripSeparator32, Me.MenuCustom8Save, Me.ToolStripSeparator33, Me.MenuCustom8Remove})
-        Me.ToolStripMenuItem90.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem90.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem90.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem90.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem90.Name = "ToolStripMenuItem90"
-        Me.ToolStripMenuItem90.Size = New System.Drawing.Size(241, 38)
-        Me.ToolStripMenuItem90.Text = "Custom Web 8"
+        Me.CustomWeb8.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb8.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom8URL, Me.ToolStripSeparator31, Me.MenuCustom8Name, Me.MenuCustom8Notes, Me.ToolStripSeparator32, Me.MenuCustom8Save, Me.ToolStripSeparator33, Me.MenuCustom8Remove})
+        Me.CustomWeb8.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb8.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb8.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb8.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb8.Name = "CustomWeb8"
+        Me.CustomWeb8.Size = New System.Drawing.Size(241, 38)
+        Me.CustomWeb8.Text = "Custom Web 8"
         '
         'MenuCustom8URL
         '
@@ -524,7 +524,7 @@ Partial Class Main
         '
         'lblCustom7
         '
-        Me.lblCustom7.ContextMenuStrip = Me.ContextMenuStrip7
+        Me.lblCustom7.ContextMenuStrip = Me.ContextCustomWeb7
         Me.lblCustom7.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom7.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -535,26 +535,26 @@ Partial Class Main
         Me.lblCustom7.Text = "Web7"
         Me.lblCustom7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip7
+        'ContextCustomWeb7
         '
-        Me.ContextMenuStrip7.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip7.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip7.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem87})
-        Me.ContextMenuStrip7.Name = "ContextMyPc"
-        Me.ContextMenuStrip7.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb7.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb7.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb7.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb7})
+        Me.ContextCustomWeb7.Name = "ContextMyPc"
+        Me.ContextCustomWeb7.Size = New System.Drawing.Size(242, 42)
         '
-        'ToolStripMenuItem87
+        'CustomWeb7
         '
-        Me.ToolStripMenuItem87.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem87.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom7URL, Me.ToolStripSeparator28, Me.MenuCustom7Name, Me.MenuCustom7Notes, Me.ToolStripSeparator29, Me.MenuCustom7Save, Me.ToolStripSeparator30, Me.MenuCustom7Remove})
-        Me.ToolStripMenuItem87.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem87.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem87.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem87.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem87.Name = "ToolStripMenuItem87"
-        Me.ToolStripMenuItem87.Size = New System.Drawing.Size(241, 38)
-        Me.ToolStripMenuItem87.Text = "Custom Web 7"
+        Me.CustomWeb7.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom7URL, Me.ToolStripSeparator28, Me.MenuCustom7Name, Me.MenuCustom7Notes, Me.ToolStripSeparator29, Me.MenuCustom7Save, Me.ToolStripSeparator30, Me.MenuCustom7Remove})
+        Me.CustomWeb7.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb7.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb7.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb7.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb7.Name = "CustomWeb7"
+        Me.CustomWeb7.Size = New System.Drawing.Size(241, 38)
+        Me.CustomWeb7.Text = "Custom Web 7"
         '
         'MenuCustom7URL
         '
@@ -621,7 +621,7 @@ Partial Class Main
         '
         'lblCustom6
         '
-        Me.lblCustom6.ContextMenuStrip = Me.ContextMenuStrip6
+        Me.lblCustom6.ContextMenuStrip = Me.ContextCustomWeb6
         Me.lblCustom6.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom6.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -632,14 +632,14 @@ Partial Class Main
         Me.lblCustom6.Text = "Web6"
         Me.lblCustom6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip6
+        'ContextCustomWeb6
         '
-        Me.ContextMenuStrip6.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip6.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip6.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb6})
-        Me.ContextMenuStrip6.Name = "ContextMyPc"
-        Me.ContextMenuStrip6.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb6.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb6.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb6.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb6})
+        Me.ContextCustomWeb6.Name = "ContextMyPc"
+        Me.ContextCustomWeb6.Size = New System.Drawing.Size(242, 42)
         '
         'CustomWeb6
         '
@@ -771,16 +771,16 @@ Partial Class Main
         Me.ContextMenuMyMail.BackColor = System.Drawing.SystemColors.Control
         Me.ContextMenuMyMail.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
         Me.ContextMenuMyMail.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuMyMail.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripSeparator61, Me.AOLMailToolStripMenuItem, Me.GoogleMailGmailToolStripMenuItem, Me.MicrosoftMailOutlookToolStripMenuItem, Me.YahooMailToolStripMenuItem, Me.ToolStripSeparator43, Me.ToolStripMenuItem2})
+        Me.ContextMenuMyMail.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowitworksMailToolStripMenuItem, Me.ToolStripSeparator61, Me.AOLMailToolStripMenuItem, Me.GoogleMailGmailToolStripMenuItem, Me.MicrosoftMailOutlookToolStripMenuItem, Me.YahooMailToolStripMenuItem, Me.ToolStripSeparator43, Me.MyMailCustomToolStripMenuItem})
         Me.ContextMenuMyMail.Name = "ContextMyPc"
         Me.ContextMenuMyMail.Size = New System.Drawing.Size(333, 244)
         '
-        'ToolStripMenuItem4
+        'HowitworksMailToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.Image = My.Resources.Resources.mailBox656678
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(332, 38)
-        Me.ToolStripMenuItem4.Text = "How does it work. (click)"
+        Me.HowitworksMailToolStripMenuItem.Image = My.Resources.Resources.mailBox656678
+        Me.HowitworksMailToolStripMenuItem.Name = "HowitworksMailToolStripMenuItem"
+        Me.HowitworksMailToolStripMenuItem.Size = New System.Drawing.Size(332, 38)
+        Me.HowitworksMailToolStripMenuItem.Text = "How does it work. (click)"
         '
         'ToolStripSeparator61
         '
@@ -820,17 +820,17 @@ Partial Class Main
         Me.ToolStripSeparator43.Name = "ToolStripSeparator43"
         Me.ToolStripSeparator43.Size = New System.Drawing.Size(329, 6)
         '
-        'ToolStripMenuItem2
+        'MyMailCustomToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContextMyMailURL, Me.ToolStripSeparator23, Me.ContextMailSave, Me.ToolStripSeparator44, Me.ContextMailRemove})
-        Me.ToolStripMenuItem2.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem2.Image = My.Resources.Resources.mailBox656678
-        Me.ToolStripMenuItem2.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem2.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(332, 38)
-        Me.ToolStripMenuItem2.Text = "MyMail (Custom)"
+        Me.MyMailCustomToolStripMenuItem.BackColor = System.Drawing.SystemColors.Control
+        Me.MyMailCustomToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContextMyMailURL, Me.ToolStripSeparator23, Me.ContextMailSave, Me.ToolStripSeparator44, Me.ContextMailRemove})
+        Me.MyMailCustomToolStripMenuItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.MyMailCustomToolStripMenuItem.Image = My.Resources.Resources.mailBox656678
+        Me.MyMailCustomToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.MyMailCustomToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.MyMailCustomToolStripMenuItem.Name = "MyMailCustomToolStripMenuItem"
+        Me.MyMailCustomToolStripMenuItem.Size = New System.Drawing.Size(332, 38)
+        Me.MyMailCustomToolStripMenuItem.Text = "MyMail (Custom)"
         '
         'ContextMyMailURL
         '
@@ -866,13 +866,13 @@ Partial Class Main
         Me.ContextMailRemove.Size = New System.Drawing.Size(376, 38)
         Me.ContextMailRemove.Text = "Remove"
         '
-        'Timer1
+        'ListenTimer
         '
-        Me.Timer1.Interval = 5000
+        Me.ListenTimer.Interval = 5000
         '
-        'Timer2
+        'ClearTextTimer
         '
-        Me.Timer2.Interval = 12000
+        Me.ClearTextTimer.Interval = 12000
         '
         'lblBlueBar
         '
@@ -886,17 +886,17 @@ Partial Class Main
         Me.lblBlueBar.TabIndex = 620
         Me.lblBlueBar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lblCatSeperatorUSA
+        'lblCatSeparatorUSA
         '
-        Me.lblCatSeperatorUSA.BackColor = System.Drawing.Color.Black
-        Me.lblCatSeperatorUSA.Cursor = System.Windows.Forms.Cursors.Default
-        Me.lblCatSeperatorUSA.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCatSeperatorUSA.ForeColor = System.Drawing.Color.White
-        Me.lblCatSeperatorUSA.Location = New System.Drawing.Point(143, 508)
-        Me.lblCatSeperatorUSA.Name = "lblCatSeperatorUSA"
-        Me.lblCatSeperatorUSA.Size = New System.Drawing.Size(3, 40)
-        Me.lblCatSeperatorUSA.TabIndex = 622
-        Me.lblCatSeperatorUSA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblCatSeparatorUSA.BackColor = System.Drawing.Color.Black
+        Me.lblCatSeparatorUSA.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblCatSeparatorUSA.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCatSeparatorUSA.ForeColor = System.Drawing.Color.White
+        Me.lblCatSeparatorUSA.Location = New System.Drawing.Point(143, 508)
+        Me.lblCatSeparatorUSA.Name = "lblCatSeparatorUSA"
+        Me.lblCatSeparatorUSA.Size = New System.Drawing.Size(3, 40)
+        Me.lblCatSeparatorUSA.TabIndex = 622
+        Me.lblCatSeparatorUSA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblMyPC
         '

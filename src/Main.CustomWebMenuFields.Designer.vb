@@ -7,8 +7,8 @@ Partial Class Main
     Friend WithEvents MenuCustom5Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom5Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip10 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb10 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom10URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator37 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom10Name As System.Windows.Forms.ToolStripTextBox
@@ -17,8 +17,8 @@ Partial Class Main
     Friend WithEvents MenuCustom10Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator39 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom10Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip9 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem93 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb9 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom9URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom9Name As System.Windows.Forms.ToolStripTextBox
@@ -27,8 +27,8 @@ Partial Class Main
     Friend WithEvents MenuCustom9Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator36 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom9Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip8 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb8 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom8URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom8Name As System.Windows.Forms.ToolStripTextBox
@@ -37,8 +37,8 @@ Partial Class Main
     Friend WithEvents MenuCustom8Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom8Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip7 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem87 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextCustomWeb7 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CustomWeb7 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom7URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom7Name As System.Windows.Forms.ToolStripTextBox
@@ -47,7 +47,7 @@ Partial Class Main
     Friend WithEvents MenuCustom7Save As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuCustom7Remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStrip6 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextCustomWeb6 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CustomWeb6 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCustom6URL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator

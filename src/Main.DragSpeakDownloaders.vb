@@ -20,7 +20,7 @@ Partial Public Class Main
     Friend WithEvents MicrosoftMailOutlookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YahooMailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator43 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowitworksMailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator61 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ForbesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WellsFargoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -30,7 +30,7 @@ Partial Class Main
     Friend WithEvents PicLivejournalR As System.Windows.Forms.PictureBox
     Friend WithEvents PicAvitoR As System.Windows.Forms.PictureBox
     Friend WithEvents PicAliexpressR As System.Windows.Forms.PictureBox
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoWorldSiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
 
     Friend WithEvents PicMarcaES As System.Windows.Forms.PictureBox

@@ -560,7 +560,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub GoWorldSiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoWorldSiteToolStripMenuItem.Click
         Call goworldgo()
     End Sub
 

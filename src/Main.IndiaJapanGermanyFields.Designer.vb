@@ -1,7 +1,7 @@
 Partial Class Main
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DownloaderInformatiomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownloaderInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextRight As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents PicToolsThings As System.Windows.Forms.PictureBox
     Friend WithEvents ToolStripExit As System.Windows.Forms.ToolStripMenuItem

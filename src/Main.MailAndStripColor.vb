@@ -99,7 +99,7 @@ Partial Public Class Main
         RotateEarthNo()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub HowitworksMailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowitworksMailToolStripMenuItem.Click
         ' The spoken help runs first, and then the mail menu opens.
         speak("select any 1 of the 4 services below, or, choose My Mail, custom, and define your own custom mail URL, and save. when done, just click the mailbox icon to launch to that mail service ")
         ContextMenuMyMail.Show()

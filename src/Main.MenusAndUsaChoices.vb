@@ -194,7 +194,7 @@ Partial Public Class Main
   ''' <summary>
   ''' The Antarctica and Nigeria entries open their own groups of links, in the regions below.
   ''' </summary>
-  Private Sub contextAntartica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextAntartica.Click
+  Private Sub contextAntarctica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextAntarctica.Click
     GoAntarctica()
   End Sub
 
@@ -500,7 +500,7 @@ Partial Public Class Main
         ShowMyNotes()
 
       Case Windows.Forms.MouseButtons.Middle
-        ' The middle button starts a listen session, which Timer1 ends.
+        ' The middle button starts a listen session, which ListenTimer ends.
         ListenOn()
 
     End Select
@@ -510,18 +510,18 @@ Partial Public Class Main
   ''' Ends a listen session with a beep. Turning itself off makes the timer one-shot, so each
   ''' session has to enable it again.
   ''' </summary>
-  Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+  Private Sub ListenTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListenTimer.Tick
     ListenOff()
     playMicBeep1()
-    Timer1.Enabled = False
+    ListenTimer.Enabled = False
   End Sub
 
   ''' <summary>
   ''' Clears the text box once after the interval, then stops itself until it is enabled again.
   ''' </summary>
-  Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+  Private Sub ClearTextTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearTextTimer.Tick
     TextBox.Text = ""
-    Timer2.Enabled = False
+    ClearTextTimer.Enabled = False
   End Sub
 
 #Region " Computer Control"
@@ -589,7 +589,7 @@ Partial Public Class Main
   End Sub
 #End Region
 
-  Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+  Private Sub MyDesktopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyDesktopToolStripMenuItem.Click
     speak("when you say, my desktop, all windows, except for the go world program windows, will be minimized to the taskbar.")
     ContextSpeech.Show()
   End Sub
@@ -602,7 +602,7 @@ Partial Public Class Main
     Zillow()
   End Sub
 
-  Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
+  Private Sub MyMailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyMailToolStripMenuItem.Click
     speak("when you say, my, mail, your mail box will open. to configure my, mail, right click on the mail box icon")
     ContextSpeech.Show()
   End Sub

@@ -67,19 +67,19 @@ Partial Class Main
         Me.ContextSpeech.BackColor = System.Drawing.Color.White
         Me.ContextSpeech.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
         Me.ContextSpeech.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextSpeech.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem59, Me.ToolStripSeparator45, Me.ToolStripGoWorlds, Me.ToolStripSeparator41, Me.LaunchWebsitesToolStrip, Me.ToolStripSeparator42, Me.ToolStripMoreCommands, Me.ToolStripSeparator49, Me.ToolStripTip})
+        Me.ContextSpeech.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClickEachEntryToolStripMenuItem, Me.ToolStripSeparator45, Me.ToolStripGoWorlds, Me.ToolStripSeparator41, Me.LaunchWebsitesToolStrip, Me.ToolStripSeparator42, Me.ToolStripMoreCommands, Me.ToolStripSeparator49, Me.ToolStripTip})
         Me.ContextSpeech.Name = "ContextMyPc"
         Me.ContextSpeech.Size = New System.Drawing.Size(404, 218)
         Me.ContextSpeech.Text = "GO - Notification area."
         '
-        'ToolStripMenuItem59
+        'ClickEachEntryToolStripMenuItem
         '
-        Me.ToolStripMenuItem59.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem59.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripMenuItem59.Image = My.Resources.Resources.TaskManager
-        Me.ToolStripMenuItem59.Name = "ToolStripMenuItem59"
-        Me.ToolStripMenuItem59.Size = New System.Drawing.Size(403, 38)
-        Me.ToolStripMenuItem59.Text = "Click each entry for information."
+        Me.ClickEachEntryToolStripMenuItem.BackColor = System.Drawing.SystemColors.Control
+        Me.ClickEachEntryToolStripMenuItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClickEachEntryToolStripMenuItem.Image = My.Resources.Resources.TaskManager
+        Me.ClickEachEntryToolStripMenuItem.Name = "ClickEachEntryToolStripMenuItem"
+        Me.ClickEachEntryToolStripMenuItem.Size = New System.Drawing.Size(403, 38)
+        Me.ClickEachEntryToolStripMenuItem.Text = "Click each entry for information."
         '
         'ToolStripSeparator45
         '
@@ -114,19 +114,19 @@ Partial Class Main
         '
         'ToolStripMoreCommands
         '
-        Me.ToolStripMoreCommands.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem12, Me.ToolStripSeparator53, Me.ToolStripMyPC, Me.ToolStripSeparator52, Me.contextMyNotes, Me.ToolStripSeparator47, Me.ToolStripMenuItem13, Me.ToolStripSeparator2, Me.ToolStripReadToMe, Me.ToolStripSeparator46})
+        Me.ToolStripMoreCommands.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyDesktopToolStripMenuItem, Me.ToolStripSeparator53, Me.ToolStripMyPC, Me.ToolStripSeparator52, Me.contextMyNotes, Me.ToolStripSeparator47, Me.MyMailToolStripMenuItem, Me.ToolStripSeparator2, Me.ToolStripReadToMe, Me.ToolStripSeparator46})
         Me.ToolStripMoreCommands.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStripMoreCommands.Image = My.Resources.Resources.PlusYellow
         Me.ToolStripMoreCommands.Name = "ToolStripMoreCommands"
         Me.ToolStripMoreCommands.Size = New System.Drawing.Size(403, 38)
         Me.ToolStripMoreCommands.Text = "More Commands ..."
         '
-        'ToolStripMenuItem12
+        'MyDesktopToolStripMenuItem
         '
-        Me.ToolStripMenuItem12.Image = My.Resources.Resources.computer
-        Me.ToolStripMenuItem12.Name = "ToolStripMenuItem12"
-        Me.ToolStripMenuItem12.Size = New System.Drawing.Size(265, 30)
-        Me.ToolStripMenuItem12.Text = "My Desktop (click)"
+        Me.MyDesktopToolStripMenuItem.Image = My.Resources.Resources.computer
+        Me.MyDesktopToolStripMenuItem.Name = "MyDesktopToolStripMenuItem"
+        Me.MyDesktopToolStripMenuItem.Size = New System.Drawing.Size(265, 30)
+        Me.MyDesktopToolStripMenuItem.Text = "My Desktop (click)"
         '
         'ToolStripSeparator53
         '
@@ -157,12 +157,12 @@ Partial Class Main
         Me.ToolStripSeparator47.Name = "ToolStripSeparator47"
         Me.ToolStripSeparator47.Size = New System.Drawing.Size(262, 6)
         '
-        'ToolStripMenuItem13
+        'MyMailToolStripMenuItem
         '
-        Me.ToolStripMenuItem13.Image = My.Resources.Resources.mailBox656678
-        Me.ToolStripMenuItem13.Name = "ToolStripMenuItem13"
-        Me.ToolStripMenuItem13.Size = New System.Drawing.Size(265, 30)
-        Me.ToolStripMenuItem13.Text = "My Mail (click)"
+        Me.MyMailToolStripMenuItem.Image = My.Resources.Resources.mailBox656678
+        Me.MyMailToolStripMenuItem.Name = "MyMailToolStripMenuItem"
+        Me.MyMailToolStripMenuItem.Size = New System.Drawing.Size(265, 30)
+        Me.MyMailToolStripMenuItem.Text = "My Mail (click)"
         '
         'ToolStripSeparator2
         '
@@ -211,14 +211,14 @@ Partial Class Main
         Me.contextBeep.Size = New System.Drawing.Size(398, 30)
         Me.contextBeep.Text = "When you click the mic ...  (click)"
         '
-        'ContextMenuStrip1
+        'ContextCustomWeb1
         '
-        Me.ContextMenuStrip1.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip1.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip1.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb1})
-        Me.ContextMenuStrip1.Name = "ContextMyPc"
-        Me.ContextMenuStrip1.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb1.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb1.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb1.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb1})
+        Me.ContextCustomWeb1.Name = "ContextMyPc"
+        Me.ContextCustomWeb1.Size = New System.Drawing.Size(242, 42)
         '
         'CustomWeb1
         '
@@ -295,26 +295,26 @@ Partial Class Main
         Me.MenuCustom1Remove.Size = New System.Drawing.Size(353, 38)
         Me.MenuCustom1Remove.Text = "Remove"
         '
-        'ContextMenuStrip2
+        'ContextCustomWeb2
         '
-        Me.ContextMenuStrip2.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip2.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip2.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem74})
-        Me.ContextMenuStrip2.Name = "ContextMyPc"
-        Me.ContextMenuStrip2.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb2.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb2.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb2.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb2})
+        Me.ContextCustomWeb2.Name = "ContextMyPc"
+        Me.ContextCustomWeb2.Size = New System.Drawing.Size(242, 42)
         '
-        'ToolStripMenuItem74
+        'CustomWeb2
         '
-        Me.ToolStripMenuItem74.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem74.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom2URL, Me.ToolStripSeparator1, Me.MenuCustom2Name, Me.MenuCustom2Notes, Me.ToolStripSeparator9, Me.MenuCustom2Save, Me.ToolStripSeparator13, Me.MenuCustom2Remove})
-        Me.ToolStripMenuItem74.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem74.Image = My.Resources.Resources.SquareBluePlus
-        Me.ToolStripMenuItem74.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem74.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ToolStripMenuItem74.Name = "ToolStripMenuItem74"
-        Me.ToolStripMenuItem74.Size = New System.Drawing.Size(241, 38)
-        Me.ToolStripMenuItem74.Text = "Custom Web 2"
+        Me.CustomWeb2.BackColor = System.Drawing.SystemColors.Control
+        Me.CustomWeb2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCustom2URL, Me.ToolStripSeparator1, Me.MenuCustom2Name, Me.MenuCustom2Notes, Me.ToolStripSeparator9, Me.MenuCustom2Save, Me.ToolStripSeparator13, Me.MenuCustom2Remove})
+        Me.CustomWeb2.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.CustomWeb2.Image = My.Resources.Resources.SquareBluePlus
+        Me.CustomWeb2.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CustomWeb2.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CustomWeb2.Name = "CustomWeb2"
+        Me.CustomWeb2.Size = New System.Drawing.Size(241, 38)
+        Me.CustomWeb2.Text = "Custom Web 2"
         '
         'MenuCustom2URL
         '
@@ -395,7 +395,7 @@ Partial Class Main
         'ContextCountries
         '
         Me.ContextCountries.Font = New System.Drawing.Font("Comic Sans MS", 24.0!, System.Drawing.FontStyle.Bold)
-        Me.ContextCountries.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextAfrica, Me.contextAntarticaContinent, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripSeparator48, Me.ToolStripGoWorld})
+        Me.ContextCountries.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextAfrica, Me.contextAntarcticaContinent, Me.contextAsia, Me.contextAustraliaContinent, Me.contextEurope, Me.contextNorthAmerica, Me.contextSouthAmerica, Me.ToolStripSeparator48, Me.ToolStripGoWorld})
         Me.ContextCountries.Name = "ContextRight"
         Me.ContextCountries.Size = New System.Drawing.Size(249, 314)
         Me.ContextCountries.Text = "Show/Hide Chinese Webs"
@@ -421,37 +421,37 @@ Partial Class Main
         Me.contextNigeria.Size = New System.Drawing.Size(168, 38)
         Me.contextNigeria.Text = "Nigeria"
         '
-        'contextAntarticaContinent
+        'contextAntarcticaContinent
         '
-        Me.contextAntarticaContinent.BackColor = System.Drawing.SystemColors.Control
-        Me.contextAntarticaContinent.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextAntartica})
-        Me.contextAntarticaContinent.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.contextAntarticaContinent.Image = My.Resources.Resources.antarctia
-        Me.contextAntarticaContinent.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.contextAntarticaContinent.Name = "contextAntarticaContinent"
-        Me.contextAntarticaContinent.Size = New System.Drawing.Size(248, 38)
-        Me.contextAntarticaContinent.Text = "Antarctica"
+        Me.contextAntarcticaContinent.BackColor = System.Drawing.SystemColors.Control
+        Me.contextAntarcticaContinent.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextAntarctica})
+        Me.contextAntarcticaContinent.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextAntarcticaContinent.Image = My.Resources.Resources.antarctia
+        Me.contextAntarcticaContinent.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextAntarcticaContinent.Name = "contextAntarcticaContinent"
+        Me.contextAntarcticaContinent.Size = New System.Drawing.Size(248, 38)
+        Me.contextAntarcticaContinent.Text = "Antarctica"
         '
-        'contextAntartica
+        'contextAntarctica
         '
-        Me.contextAntartica.BackColor = System.Drawing.SystemColors.Control
-        Me.contextAntartica.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.contextAntartica.Image = My.Resources.Resources.antarctica
-        Me.contextAntartica.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.contextAntartica.Name = "contextAntartica"
-        Me.contextAntartica.Size = New System.Drawing.Size(196, 38)
-        Me.contextAntartica.Text = "Antarctica"
+        Me.contextAntarctica.BackColor = System.Drawing.SystemColors.Control
+        Me.contextAntarctica.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextAntarctica.Image = My.Resources.Resources.antarctica
+        Me.contextAntarctica.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextAntarctica.Name = "contextAntarctica"
+        Me.contextAntarctica.Size = New System.Drawing.Size(196, 38)
+        Me.contextAntarctica.Text = "Antarctica"
         '
-        'ToolStripMenuItem5
+        'contextAsia
         '
-        Me.ToolStripMenuItem5.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripGOchina, Me.ToolStripIndia, Me.ToolStripGOjapan, Me.ToolStripGOrussia})
-        Me.ToolStripMenuItem5.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem5.Image = My.Resources.Resources.Asia
-        Me.ToolStripMenuItem5.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(248, 38)
-        Me.ToolStripMenuItem5.Text = "Asia"
+        Me.contextAsia.BackColor = System.Drawing.SystemColors.Control
+        Me.contextAsia.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripGOchina, Me.ToolStripIndia, Me.ToolStripGOjapan, Me.ToolStripGOrussia})
+        Me.contextAsia.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextAsia.Image = My.Resources.Resources.Asia
+        Me.contextAsia.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextAsia.Name = "contextAsia"
+        Me.contextAsia.Size = New System.Drawing.Size(248, 38)
+        Me.contextAsia.Text = "Asia"
         '
         'ToolStripGOchina
         '
@@ -493,16 +493,16 @@ Partial Class Main
         Me.ToolStripGOrussia.Size = New System.Drawing.Size(166, 38)
         Me.ToolStripGOrussia.Text = "Russia"
         '
-        'ToolStripMenuItem6
+        'contextAustraliaContinent
         '
-        Me.ToolStripMenuItem6.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripAustralia})
-        Me.ToolStripMenuItem6.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem6.Image = My.Resources.Resources.Australia
-        Me.ToolStripMenuItem6.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(248, 38)
-        Me.ToolStripMenuItem6.Text = "Australia"
+        Me.contextAustraliaContinent.BackColor = System.Drawing.SystemColors.Control
+        Me.contextAustraliaContinent.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripAustralia})
+        Me.contextAustraliaContinent.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextAustraliaContinent.Image = My.Resources.Resources.Australia
+        Me.contextAustraliaContinent.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextAustraliaContinent.Name = "contextAustraliaContinent"
+        Me.contextAustraliaContinent.Size = New System.Drawing.Size(248, 38)
+        Me.contextAustraliaContinent.Text = "Australia"
         '
         'ToolStripAustralia
         '
@@ -514,16 +514,16 @@ Partial Class Main
         Me.ToolStripAustralia.Size = New System.Drawing.Size(184, 38)
         Me.ToolStripAustralia.Text = "Australia"
         '
-        'ToolStripMenuItem7
+        'contextEurope
         '
-        Me.ToolStripMenuItem7.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripGOfrance, Me.ToolStripGOgermany, Me.ToolStripGoGreatBritain, Me.ToolStripGOitaly, Me.ToolStripGoNetherlands, Me.ToolStripGOspain})
-        Me.ToolStripMenuItem7.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem7.Image = My.Resources.Resources.Europe
-        Me.ToolStripMenuItem7.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(248, 38)
-        Me.ToolStripMenuItem7.Text = "Europe"
+        Me.contextEurope.BackColor = System.Drawing.SystemColors.Control
+        Me.contextEurope.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripGOfrance, Me.ToolStripGOgermany, Me.ToolStripGoGreatBritain, Me.ToolStripGOitaly, Me.ToolStripGoNetherlands, Me.ToolStripGOspain})
+        Me.contextEurope.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextEurope.Image = My.Resources.Resources.Europe
+        Me.contextEurope.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextEurope.Name = "contextEurope"
+        Me.contextEurope.Size = New System.Drawing.Size(248, 38)
+        Me.contextEurope.Text = "Europe"
         '
         'ToolStripGOfrance
         '
@@ -585,16 +585,16 @@ Partial Class Main
         Me.ToolStripGOspain.Size = New System.Drawing.Size(226, 44)
         Me.ToolStripGOspain.Text = "Spain"
         '
-        'ToolStripMenuItem8
+        'contextNorthAmerica
         '
-        Me.ToolStripMenuItem8.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem8.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripGoCanada, Me.ToolStripMexico, Me.ToolStripGOusa})
-        Me.ToolStripMenuItem8.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem8.Image = My.Resources.Resources.NorthAmerica
-        Me.ToolStripMenuItem8.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(248, 38)
-        Me.ToolStripMenuItem8.Text = "North America"
+        Me.contextNorthAmerica.BackColor = System.Drawing.SystemColors.Control
+        Me.contextNorthAmerica.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripGoCanada, Me.ToolStripMexico, Me.ToolStripGOusa})
+        Me.contextNorthAmerica.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextNorthAmerica.Image = My.Resources.Resources.NorthAmerica
+        Me.contextNorthAmerica.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextNorthAmerica.Name = "contextNorthAmerica"
+        Me.contextNorthAmerica.Size = New System.Drawing.Size(248, 38)
+        Me.contextNorthAmerica.Text = "North America"
         '
         'ToolStripGoCanada
         '
@@ -626,16 +626,16 @@ Partial Class Main
         Me.ToolStripGOusa.Size = New System.Drawing.Size(175, 38)
         Me.ToolStripGOusa.Text = "USA"
         '
-        'ToolStripMenuItem9
+        'contextSouthAmerica
         '
-        Me.ToolStripMenuItem9.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripMenuItem9.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBrazil})
-        Me.ToolStripMenuItem9.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem9.Image = My.Resources.Resources.SouthAmerica
-        Me.ToolStripMenuItem9.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(248, 38)
-        Me.ToolStripMenuItem9.Text = "South America"
+        Me.contextSouthAmerica.BackColor = System.Drawing.SystemColors.Control
+        Me.contextSouthAmerica.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBrazil})
+        Me.contextSouthAmerica.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.contextSouthAmerica.Image = My.Resources.Resources.SouthAmerica
+        Me.contextSouthAmerica.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.contextSouthAmerica.Name = "contextSouthAmerica"
+        Me.contextSouthAmerica.Size = New System.Drawing.Size(248, 38)
+        Me.contextSouthAmerica.Text = "South America"
         '
         'ToolStripBrazil
         '
@@ -705,7 +705,7 @@ Partial Class Main
         'ContextRight
         '
         Me.ContextRight.Font = New System.Drawing.Font("Comic Sans MS", 24.0!, System.Drawing.FontStyle.Bold)
-        Me.ContextRight.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemShowVideos, Me.ToolStripSeparator3, Me.StripColorToolStripMenuItem, Me.ToolStripSeparator60, Me.ToolStripMenuItem11, Me.ToolStripSeparator8, Me.ToolStripMenuItem3, Me.ToolStripSeparator51, Me.ToolStripExit})
+        Me.ContextRight.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemShowVideos, Me.ToolStripSeparator3, Me.StripColorToolStripMenuItem, Me.ToolStripSeparator60, Me.ComputerToolStripMenuItem, Me.ToolStripSeparator8, Me.GoWorldSiteToolStripMenuItem, Me.ToolStripSeparator51, Me.ToolStripExit})
         Me.ContextRight.Name = "ContextRight"
         Me.ContextRight.Size = New System.Drawing.Size(299, 218)
         Me.ContextRight.Text = "Show/Hide Chinese Webs"
@@ -738,15 +738,15 @@ Partial Class Main
         Me.ToolStripSeparator60.Name = "ToolStripSeparator60"
         Me.ToolStripSeparator60.Size = New System.Drawing.Size(295, 6)
         '
-        'ToolStripMenuItem11
+        'ComputerToolStripMenuItem
         '
-        Me.ToolStripMenuItem11.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SleepToolStripMenuItem, Me.ToolStripSeparator50, Me.RestartToolStripMenuItem, Me.ToolStripSeparator40, Me.ShutdownToolStripMenuItem})
-        Me.ToolStripMenuItem11.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem11.Image = My.Resources.Resources.computer
-        Me.ToolStripMenuItem11.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
-        Me.ToolStripMenuItem11.Size = New System.Drawing.Size(298, 38)
-        Me.ToolStripMenuItem11.Text = "Computer ..."
+        Me.ComputerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SleepToolStripMenuItem, Me.ToolStripSeparator50, Me.RestartToolStripMenuItem, Me.ToolStripSeparator40, Me.ShutdownToolStripMenuItem})
+        Me.ComputerToolStripMenuItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ComputerToolStripMenuItem.Image = My.Resources.Resources.computer
+        Me.ComputerToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ComputerToolStripMenuItem.Name = "ComputerToolStripMenuItem"
+        Me.ComputerToolStripMenuItem.Size = New System.Drawing.Size(298, 38)
+        Me.ComputerToolStripMenuItem.Text = "Computer ..."
         '
         'SleepToolStripMenuItem
         '
@@ -787,14 +787,14 @@ Partial Class Main
         Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
         Me.ToolStripSeparator8.Size = New System.Drawing.Size(295, 6)
         '
-        'ToolStripMenuItem3
+        'GoWorldSiteToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ToolStripMenuItem3.Image = My.Resources.Resources.EarthFromAbove32
-        Me.ToolStripMenuItem3.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(298, 38)
-        Me.ToolStripMenuItem3.Text = "program-site.example"
+        Me.GoWorldSiteToolStripMenuItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.GoWorldSiteToolStripMenuItem.Image = My.Resources.Resources.EarthFromAbove32
+        Me.GoWorldSiteToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.GoWorldSiteToolStripMenuItem.Name = "GoWorldSiteToolStripMenuItem"
+        Me.GoWorldSiteToolStripMenuItem.Size = New System.Drawing.Size(298, 38)
+        Me.GoWorldSiteToolStripMenuItem.Text = "program-site.example"
         '
         'ToolStripSeparator51
         '
@@ -879,7 +879,7 @@ Partial Class Main
         '
         'lblCustom1
         '
-        Me.lblCustom1.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.lblCustom1.ContextMenuStrip = Me.ContextCustomWeb1
         Me.lblCustom1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -892,7 +892,7 @@ Partial Class Main
         '
         'lblCustom2
         '
-        Me.lblCustom2.ContextMenuStrip = Me.ContextMenuStrip2
+        Me.lblCustom2.ContextMenuStrip = Me.ContextCustomWeb2
         Me.lblCustom2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -905,7 +905,7 @@ Partial Class Main
         '
         'lblCustom3
         '
-        Me.lblCustom3.ContextMenuStrip = Me.ContextMenuStrip3
+        Me.lblCustom3.ContextMenuStrip = Me.ContextCustomWeb3
         Me.lblCustom3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lblCustom3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCustom3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -916,14 +916,14 @@ Partial Class Main
         Me.lblCustom3.Text = "Web3"
         Me.lblCustom3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ContextMenuStrip3
+        'ContextCustomWeb3
         '
-        Me.ContextMenuStrip3.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip3.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
-        Me.ContextMenuStrip3.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ContextMenuStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb3})
-        Me.ContextMenuStrip3.Name = "ContextMyPc"
-        Me.ContextMenuStrip3.Size = New System.Drawing.Size(242, 42)
+        Me.ContextCustomWeb3.BackColor = System.Drawing.SystemColors.Control
+        Me.ContextCustomWeb3.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!)
+        Me.ContextCustomWeb3.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ContextCustomWeb3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomWeb3})
+        Me.ContextCustomWeb3.Name = "ContextMyPc"
+        Me.ContextCustomWeb3.Size = New System.Drawing.Size(242, 42)
         '
         'CustomWeb3
         '

@@ -39,7 +39,7 @@ Partial Class Main
     Friend WithEvents PicOpen1MX As System.Windows.Forms.PictureBox
     Friend WithEvents PicMailBox As System.Windows.Forms.PictureBox
     Friend WithEvents ContextMenuMyMail As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyMailCustomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMyMailURL As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ContextMailSave As System.Windows.Forms.ToolStripMenuItem

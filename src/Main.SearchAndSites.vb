@@ -252,7 +252,7 @@ Partial Public Class Main
         ContextSpeech.Visible = True
     End Sub
 
-    Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click
+    Private Sub ClickEachEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClickEachEntryToolStripMenuItem.Click
         ContextSpeech.Show()
     End Sub
 

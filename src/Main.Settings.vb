@@ -309,9 +309,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub TextBox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox.MouseEnter
-        ' Hovering over the box stops Timer2. This handler only disables it and never turns it
-        ' back on.
-        Timer2.Enabled = False
+        ' Hovering over the box stops ClearTextTimer. This handler only disables it and never turns
+        ' it back on.
+        ClearTextTimer.Enabled = False
     End Sub
 
 End Class

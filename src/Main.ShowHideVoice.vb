@@ -210,8 +210,8 @@ Partial Public Class Main
         lblDetected.Visible = True
         playclick()
         ' Turning the timer off then on restarts its interval from zero for each new listen.
-        Timer1.Enabled = False
-        Timer1.Enabled = True
+        ListenTimer.Enabled = False
+        ListenTimer.Enabled = True
 
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class Main
         On Error Resume Next
 
         ' The timer is stopped so it cannot interrupt a command that is already being handled.
-        Timer1.Enabled = False
+        ListenTimer.Enabled = False
         Application.DoEvents()
 
         ' Matching is exact and case-sensitive against the grammar's phrases, so "go USA" and

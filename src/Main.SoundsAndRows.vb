@@ -47,7 +47,7 @@ Partial Public Class Main
         Call youtube()
     End Sub
 
-    Private Sub DownloaderInformatiomToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DownloaderInformatiomToolStripMenuItem.Click
+    Private Sub DownloaderInformationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DownloaderInformationToolStripMenuItem.Click
         Call DownloaderInfo()
         ContextYTD.Show()
 
@@ -345,8 +345,8 @@ Partial Public Class Main
         Call Sleep(delay) : Application.DoEvents()
 
         ' The separator sits 4 pixels above the icon row.
-        lblCatSeperatorUSA.Top = CountryTop - 4
-        lblCatSeperatorUSA.Visible = True
+        lblCatSeparatorUSA.Top = CountryTop - 4
+        lblCatSeparatorUSA.Visible = True
         Call Sleep(delay) : Application.DoEvents()
 
         PicCraigsListUS.Top = CountryTop
@@ -389,7 +389,7 @@ Partial Public Class Main
     Private Sub USANo()
         ' This must hide every control that USAYes shows, or a control stays visible after another
         ' country is chosen. The separator is only used by the USA row.
-        lblCatSeperatorUSA.Visible = False
+        lblCatSeparatorUSA.Visible = False
         PicBanksUSA.Visible = False
         PicNewsUSA.Visible = False
         PicStoresUSA.Visible = False

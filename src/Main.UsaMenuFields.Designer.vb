@@ -8,20 +8,20 @@ Partial Class Main
     Friend WithEvents Picbpcrc As System.Windows.Forms.PictureBox
     Friend WithEvents Picantarcticawebcams As System.Windows.Forms.PictureBox
     Friend WithEvents Picdiscoveringantarctica As System.Windows.Forms.PictureBox
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents Timer2 As System.Windows.Forms.Timer
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListenTimer As System.Windows.Forms.Timer
+    Friend WithEvents ClearTextTimer As System.Windows.Forms.Timer
+    Friend WithEvents ComputerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SleepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator50 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RestartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator40 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ShutdownToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator51 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyDesktopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator53 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator52 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PicMyNotes As System.Windows.Forms.PictureBox
-    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyMailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PicTopBar As System.Windows.Forms.PictureBox
     Friend WithEvents lblBlueBar As System.Windows.Forms.Label
@@ -34,7 +34,7 @@ Partial Class Main
     Friend WithEvents CNNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FoxNewsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NoNewsUSAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents lblCatSeperatorUSA As System.Windows.Forms.Label
+    Friend WithEvents lblCatSeparatorUSA As System.Windows.Forms.Label
     Friend WithEvents ContextStoresUSA As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents BestBuyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TargetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

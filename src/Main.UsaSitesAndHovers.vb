@@ -424,11 +424,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Timer2 is stopped first, and ContextCountryShow runs before selectCountry, so the country
-    ''' item is selected only after that call.
+    ''' ClearTextTimer is stopped first, and ContextCountryShow runs before selectCountry, so the
+    ''' country item is selected only after that call.
     ''' </summary>
     Private Sub PicEarth_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicEarth.MouseUp
-        Timer2.Enabled = False
+        ClearTextTimer.Enabled = False
         ContextCountryShow()
         selectCountry()
     End Sub

@@ -77,7 +77,7 @@ Public Class ToolbarTests
         Try
             App.Run(Sub()
                         Dim main = App.Start()
-                        CType(main.ToolStripMenuItem11.DropDownItems(item), ToolStripMenuItem).PerformClick()
+                        CType(main.ComputerToolStripMenuItem.DropDownItems(item), ToolStripMenuItem).PerformClick()
                         Assert.True(main.Top < 0)
                         Assert.True(App.WaitFor(Function() File.Exists(log) AndAlso File.ReadAllText(log) = "shutdown: " & request & vbLf))
                     End Sub)
