@@ -645,7 +645,7 @@ Partial Public Class Main
 
         ' Clipboard.SetText throws on an empty string, so an empty selection must return before
         ' that call is reached.
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         Else
             Clipboard.SetText(MySelectedText, TextDataFormat.Text)

@@ -34,8 +34,6 @@ Partial Public Class Main
         End If
 
         lblVersion.Text = Version
-        Dim ToolTip1 As ToolTip
-        ToolTip1 = New ToolTip(Me.components)
 
         '*************************************
         ' This section checks to see if the program has been run before

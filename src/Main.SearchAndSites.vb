@@ -24,7 +24,7 @@ Partial Public Class Main
         ' The selection is empty when nothing is highlighted, and Clipboard.SetText throws on an
         ' empty string. These handlers have no error trap, so this early exit is what keeps an
         ' empty or all-space selection from raising an error.
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         ' The text is stored in the plain Text format only. Any exception from the clipboard, such
@@ -44,7 +44,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom3Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom3Notes.MouseUp
         MySelectedText = Trim(MenuCustom3Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -59,7 +59,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom4Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom4Notes.MouseUp
         MySelectedText = Trim(MenuCustom4Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -74,7 +74,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom5Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom5Notes.MouseUp
         MySelectedText = Trim(MenuCustom5Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -89,7 +89,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom6Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom6Notes.MouseUp
         MySelectedText = Trim(MenuCustom6Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -104,7 +104,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom7Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom7Notes.MouseUp
         MySelectedText = Trim(MenuCustom7Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -119,7 +119,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom8Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom8Notes.MouseUp
         MySelectedText = Trim(MenuCustom8Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -134,7 +134,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom9Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom9Notes.MouseUp
         MySelectedText = Trim(MenuCustom9Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
@@ -149,7 +149,7 @@ Partial Public Class Main
     End Sub
     Private Sub MenuCustom10Notes_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuCustom10Notes.MouseUp
         MySelectedText = Trim(MenuCustom10Notes.SelectedText)
-        If MySelectedText.ToString.Length < 1 Then
+        If MySelectedText.Length < 1 Then
             Exit Sub
         End If
         System.Windows.Forms.Clipboard.SetText(MySelectedText, TextDataFormat.Text)
